@@ -1,0 +1,52 @@
+Partial Class ImprimirPapelA4
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuP As MenuStrip
+    Friend WithEvents MenuP_Imprimir As ToolStripMenuItem
+    Friend WithEvents MenuP_Imprimir_Proprieta As ToolStripMenuItem
+    Friend WithEvents MenuP_Imprimir_Test As ToolStripMenuItem
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents ButtonFechar As Button
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents PbVolanteCom As PictureBox
+    Friend WithEvents PanelOmbraVolanteCom As Panel
+    Friend WithEvents RbVolantesFolhaCom_4 As RadioButton
+    Friend WithEvents RbVolantesFolhaCom_3 As RadioButton
+    Friend WithEvents RbVolantesFolhaCom_2 As RadioButton
+    Friend WithEvents RbVolantesFolhaCom_1 As RadioButton
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents CbImprimirNumeroVolanteCom As CheckBox
+    Friend WithEvents CbImprimirNumeroApostaCom As CheckBox
+    Friend WithEvents CbImprimirNomeJogoCom As CheckBox
+    Friend WithEvents CbImprimirApostasEmNumerosCom As CheckBox
+    Friend WithEvents PanelRBteimosinhaCom As Panel
+    Friend WithEvents RB4concursosCom As RadioButton
+    Friend WithEvents RB2ConcursosCom As RadioButton
+    Friend WithEvents CBattivaTeimosinhaCom As CheckBox
+    Friend WithEvents PrintPreviewDialogA4 As PrintPreviewDialog
+    Friend WithEvents PrintDocumentTestA4 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents RBAtivarVolanteCom As RadioButton
+    Friend WithEvents PrintDialogA4 As PrintDialog
+    Friend WithEvents PrintDocumentSistemaA4 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents RB8concursosCom As RadioButton
+    Friend WithEvents MenuP_Imprimir_Sep1 As ToolStripSeparator
+    Friend WithEvents MenuP_Imprimir_Visualizar As ToolStripMenuItem
+    Friend WithEvents PanelCotasCom As Panel
+    Friend WithEvents Label33 As Label
+    Friend WithEvents NUDcotasCom As NumericUpDown
+    Friend WithEvents CbImprimirCotasCom As CheckBox
+    Friend WithEvents TabPageVolanteVirada As TabPage
+    Friend WithEvents PbVolanteVir As PictureBox
+    Friend WithEvents PanelOmbraVolanteVir As Panel
+    Friend WithEvents RBAtivarVolanteVir As RadioButton
+    Friend WithEvents NudEsquerdaVir As NumericUpDown
+    Friend WithEvents Label43 As Label
+    Friend WithEvents NudEspacoVerticalVir As NumericUpDown
+    Friend WithEvents NudEspacoHorizontalVir As NumericUpDown
+    Friend WithEvents Label44 As Label
+    Friend WithEvents Label45 As Label
+    Friend WithEvents NudTopoVir As NumericUpDown
+    Friend WithEvents Label46 As Label
+    Friend WithEvents PanelImprimirApostasEmNumeros As Panel
+End Class

@@ -1,0 +1,53 @@
+Partial Class ImprimirPapelA4
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NudLinhaApostasEmNumerosVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents CbImprimirApostasEmNumerosVir As System.Windows.Forms.CheckBox
+    Friend WithEvents PanelImprimirNumerosDasApostas As System.Windows.Forms.Panel
+    Friend WithEvents NudLinhaNumerosApostasVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents CbImprimirNumApostasVir As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents NudLInhaNomeFechamentoVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CbImprimirNomeJogoVir As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents CbImprimirNumeroVolanteVir As System.Windows.Forms.CheckBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents NudLinhaNumeroDoVolanteVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents PanelBolaoVir2 As System.Windows.Forms.Panel
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents NUDcotasBolaoVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CbAtivarBolaoVir As System.Windows.Forms.CheckBox
+    Friend WithEvents CbMarcasVermelhasVir As System.Windows.Forms.CheckBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents RbVolantesFolhaA4Vir_1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RbVolantesFolhaA4Vir_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RbVolantesFolhaA4Vir_2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RbVolantesFolhaA4Vir_3 As System.Windows.Forms.RadioButton
+    Friend WithEvents PanelOcultoVir As System.Windows.Forms.Panel
+    Friend WithEvents NudLinhaG1Vir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents NudLinhaG3Vir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents NudLinhaG2Vir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents NudLinhaNumJogoVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents NudLinhaSurpresinhaVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents NudEspacoEntreColunasVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents NudColunasSxDezenasVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents NudEspacamentoCotasVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents NudLinhaCotasVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents PanelNudVir As System.Windows.Forms.Panel
+    Friend WithEvents LabelX As System.Windows.Forms.Label
+    Friend WithEvents NudEspacoEntreLinhasVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+End Class

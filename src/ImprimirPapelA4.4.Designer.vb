@@ -1,0 +1,56 @@
+Partial Class ImprimirPapelA4
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TimerReg As System.Windows.Forms.Timer
+    Friend WithEvents MenuP_SalvarMedidas As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuP_Salvar_Salvar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NudTraslateDxVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents NudTraslateDyVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NudHVolantePVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents NudHVolanteGVir As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents TabPageVolanteA3 As System.Windows.Forms.TabPage
+    Friend WithEvents PanelNudA3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents CbImprimirNumeroVolanteA3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents NudLinhaNumeroDoVolanteA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents NudLInhaNomeFechamentoA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CbImprimirNomeJogoA3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents NudLinhaNumerosApostasA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents CbImprimirNumApostasA3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents NudLinhaApostasEmNumerosA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents CbImprimirApostasEmNumerosA3 As System.Windows.Forms.CheckBox
+    Friend WithEvents PanelOcultoA3 As System.Windows.Forms.Panel
+    Friend WithEvents NudHVolanteGA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents NudHVolantePA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents NudTraslateDyA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents NudEspacoEntreLinhasA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NudTraslateDxA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents NudEspacoEntreColunasA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents NudColunasSxDezenasA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents NudEspacamentoCotasA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents NudLinhaCotasA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents NudLinhaSurpresinhaA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents NudLinhaNumJogoA3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+End Class
