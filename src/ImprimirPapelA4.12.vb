@@ -2,11 +2,8 @@ Imports System.Drawing.Printing
 Partial Public Class ImprimirPapelA4
     Inherits System.Windows.Forms.Form
 
-    Private TestoA3 As Single, VolanteWA3 As Single, VolanteHA3 As Single,
-        primoGruppoA3 As Single, secondoGruppoA3 As Single, terzoGruppoA3 As Single,
-        LinhaCabecalhoA3 As Single, LinhaNomeJogoA3 As Single, LinhaApostasEmNumerosA3 As Single, LinhaNumerosDasApostasA3 As Single
-    Private NumeroPaginaA3 As Integer, IncApostaA3 As Integer, IncVolanteA3 As Integer,
-        PosYRiquadroVermelhoA3 As Integer, PosXRiquadroVermelhoA3 As Integer
+    Private TestoA3 As Single
+    Private NumeroPaginaA3 As Integer
 
 #Region "DISEGNA UN VOLANTE A3"
     ''' <summary>

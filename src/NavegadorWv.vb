@@ -14,6 +14,7 @@ Public Class NavegadorWv
         Public Alert As String
         Public FecharModalAlerta As String
         Public Aumentarnumero As String
+        Public Aumentarteimosinha As String
 
         Public ClassDataSelecionarNumero As String
         Public Colocarnocarrinho As String
@@ -124,6 +125,7 @@ Public Class NavegadorWv
         Obj.Alert = "alert"
         Obj.FecharModalAlerta = "fecharModalAlerta"
         Obj.Aumentarnumero = "aumentarnumero"
+        Obj.Aumentarteimosinha = "aumentarteimosinha"
 
         Obj.ClassDataSelecionarNumero = "ng-binding selected"
         Obj.Colocarnocarrinho = "colocarnocarrinho"
@@ -138,7 +140,7 @@ Public Class NavegadorWv
         Obj.TextStyleDisplay = "block"
     End Sub
     Public Function LevaJson(S As String) As String
-        S = Text.RegularExpressions.Regex.Unescape(S)
+        S = System.Text.RegularExpressions.Regex.Unescape(S)
         ' ExecuteScriptAsync returns the result JSON-encoded, so a string comes back wrapped in
         ' quotes with escapes. Unescape, then drop the first and last character: "\"hidden\""
         ' becomes hidden. A null result arrives as null and comes out as ul, which matches no
@@ -251,10 +253,9 @@ Public Class NavegadorWv
     Private Async Function VerificaConta() As Task(Of String)
         Dim S As String = LevaJson(Await WvMegasena.CoreWebView2.ExecuteScriptAsync("document.getElementById(""" & Obj.Suaconta & """).getAttribute(""" & Obj.TagClass & """);"))
         If S = Obj.TextClassSuaConta Or My.Computer.Name = "WORKSTATION.example" Then
-            VerificaConta = "ok"
-            Exit Function
+            Return "ok"
         End If
-        VerificaConta = "no"
+        Return "no"
     End Function
     Private Async Sub MenuS_ColocarNoCarrinho_Iniciar_Click(sender As Object, e As EventArgs) Handles MenuS_ColocarNoCarrinho_Iniciar.Click
         Try
@@ -310,11 +311,10 @@ Public Class NavegadorWv
             Dim S As String = LevaJson(Await WvMegasena.CoreWebView2.ExecuteScriptAsync("document.getElementsByTagName(""" & Obj.H1NomeJogo & """)[" & i & "].innerText;"))
             If S = Obj.NomeJogo Or S = Obj.NomeJogoVirada Then
                 Jogo = S
-                VerificaPagina = "ok"
-                Exit Function
+                Return "ok"
             End If
         Next
-        VerificaPagina = "no"
+        Return "no"
     End Function
     ''' <summary>
     ''' Each tick handles one bet. The timer is stopped first so that a new tick cannot start while

@@ -189,9 +189,9 @@ Namespace com.telmetec.WsAppP
         End Sub
         
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://telmetec.com//TagCarringoLotofacilComUser", RequestNamespace:="http://telmetec.com//", ResponseNamespace:="http://telmetec.com//", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-        Public Function TagCarringoLotofacilComUser(ByVal UserName As String) As TipoCarrinhoLotofacil
+        Public Function TagCarringoLotofacilComUser(ByVal UserName As String) As Global.P.Megasena.com.telmetec.sorteios.TipoCarrinhoLotofacil
             Dim results() As Object = Me.Invoke("TagCarringoLotofacilComUser", New Object() {UserName})
-            Return CType(results(0),TipoCarrinhoLotofacil)
+            Return CType(results(0),Global.P.Megasena.com.telmetec.sorteios.TipoCarrinhoLotofacil)
         End Function
         
         Public Overloads Sub TagCarringoLotofacilComUserAsync(ByVal UserName As String)
@@ -261,9 +261,9 @@ Namespace com.telmetec.WsAppP
         End Sub
         
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://telmetec.com//TagCarringoMegasenaComUser", RequestNamespace:="http://telmetec.com//", ResponseNamespace:="http://telmetec.com//", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-        Public Function TagCarringoMegasenaComUser(ByVal UserName As String) As TipoCarrinhoMegasena
+        Public Function TagCarringoMegasenaComUser(ByVal UserName As String) As Global.P.Megasena.NavegadorWv.TipoCarrinhoMegasena
             Dim results() As Object = Me.Invoke("TagCarringoMegasenaComUser", New Object() {UserName})
-            Return CType(results(0),TipoCarrinhoMegasena)
+            Return CType(results(0),Global.P.Megasena.NavegadorWv.TipoCarrinhoMegasena)
         End Function
         
         Public Overloads Sub TagCarringoMegasenaComUserAsync(ByVal UserName As String)

@@ -1,5 +1,5 @@
 Imports Microsoft.Web.WebView2.Core
-Namespace Microsoft.Web.WebView2.Core
+Namespace Global.Microsoft.Web.WebView2.Core
 ''' <summary>
 ''' An exception thrown when WebView2 fails to create the environment due to WebView2 Runtime not installed.
 ''' </summary>
