@@ -63,6 +63,16 @@ Public Class Gui
         Next
     End Sub
 
+    ''' <summary>Lets the message loop run until the condition holds, for at most 30 seconds.</summary>
+    Public Shared Sub WaitFor(condition As Func(Of Boolean))
+        Dim limit = DateTime.Now.AddSeconds(30)
+        Do Until condition()
+            If DateTime.Now > limit Then Throw New TimeoutException("waited in vain")
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+
     ''' <summary>Types into the only text box of Visual Basic's InputBox and presses OK.</summary>
     Public Shared Function TypeInInputBox(f As Form, value As String) As Boolean
         If f.GetType() IsNot GetType(Form) Then Return False
