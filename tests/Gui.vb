@@ -4,7 +4,7 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs a test's steps on a thread of their own with a message loop, as the program runs, and
+''' Runs a test's steps on the thread of the message loop, as the program runs, and
 ''' plays the user at every modal window that opens meanwhile: Answer gets each new one and says
 ''' whether it dealt with it; otherwise a message box gets OK and any other dialog Cancel.
 ''' The text of every message box shown is kept in Messages.
@@ -19,9 +19,32 @@ Public Class Gui
         Return If(field Is Nothing, Nothing, CStr(field.GetValue(f)))
     End Function
 
+    ''' <summary>
+    ''' One thread with a message loop serves every test, as the program has one: Mono's Windows
+    ''' Forms context hands awaited work back to the thread that first used it.
+    ''' </summary>
+    Private Shared Ui As Control
+
+    Private Shared Sub StartUi()
+        If Ui IsNot Nothing Then Return
+        Dim ready As New ManualResetEvent(False)
+        Dim thread As New Thread(
+            Sub()
+                Ui = New Control()
+                Dim handle = Ui.Handle
+                ready.Set()
+                Application.Run()
+            End Sub) With {.IsBackground = True}
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        ready.WaitOne()
+    End Sub
+
     Public Sub Run(steps As Action)
+        StartUi()
         Dim failure As Exception = Nothing
-        Dim worker As New Thread(
+        Dim finished As New ManualResetEvent(False)
+        Ui.BeginInvoke(New Action(
             Sub()
                 Dim timer As New Windows.Forms.Timer With {.Interval = 100}
                 AddHandler timer.Tick, AddressOf Look
@@ -31,16 +54,14 @@ Public Class Gui
                 Catch ex As Exception
                     failure = ex
                 Finally
-                    timer.Stop()
+                    timer.Dispose()
                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                         f.Dispose()
                     Next
+                    finished.Set()
                 End Try
-            End Sub)
-        worker.SetApartmentState(ApartmentState.STA)
-        worker.Start()
-        If Not worker.Join(TimeSpan.FromMinutes(3)) Then
-            worker.Abort()
+            End Sub))
+        If Not finished.WaitOne(TimeSpan.FromMinutes(3)) Then
             Throw New TimeoutException("the steps did not end; messages: " & String.Join(" | ", Messages))
         End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
@@ -51,6 +72,7 @@ Public Class Gui
     ''' a later tick.
     ''' </summary>
     Private Sub Look(sender As Object, e As EventArgs)
+        Seen.RemoveWhere(Function(f) Not f.Visible) ' a dialog that the program shows again is new
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Visible AndAlso f.Modal AndAlso Seen.Add(f) Then
                 Dim text As String = MessageText(f)
@@ -62,6 +84,39 @@ Public Class Gui
             End If
         Next
     End Sub
+
+    ''' <summary>
+    ''' Starts the main window as the program does, and waits until its trial prompt has been
+    ''' answered, as a user does before anything else.
+    ''' </summary>
+    Public Shared Function StartMain() As Inicio
+        Dim main As New Inicio()
+        main.Show()
+        WaitFor(Function() Not main.TimerAtivar.Enabled)
+        Return main
+    End Function
+
+    Public Shared Function GameFile(ParamArray lines() As String) As String
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "jogo" & Guid.NewGuid().ToString("N") & ".txt")
+        IO.File.WriteAllLines(path, lines)
+        Return path
+    End Function
+
+    ''' <summary>
+    ''' The file's lines go through ImportarTxt as after its Abrir dialog: preview, delimiter, OK.
+    ''' </summary>
+    Public Shared Function Import(path As String, delimiter As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim dialog = TryCast(f, ImportarTxt)
+                   If dialog Is Nothing Then Return False
+                   dialog.TextBoxPath.Text = path
+                   dialog.Carica10records(path)
+                   dialog.Controls.Find(delimiter, True).OfType(Of RadioButton).Single().Checked = True
+                   dialog.AssegnaListView()
+                   dialog.ButtonOk.PerformClick()
+                   Return True
+               End Function
+    End Function
 
     ''' <summary>Lets the message loop run until the condition holds, for at most 30 seconds.</summary>
     Public Shared Sub WaitFor(condition As Func(Of Boolean))

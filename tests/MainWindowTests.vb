@@ -1,41 +1,16 @@
-Imports System.IO
-
 ''' <summary>
 ''' Jobs 3 and 4 through the main window: Carregar jogo with ImportarTxt, and Mudar for the cost
 ''' of a simple bet. Each test starts the main window as the program does; its trial prompt is
 ''' closed with Fechar.
 ''' </summary>
 Public Class MainWindowTests
-    Private Shared Function GameFile(ParamArray lines() As String) As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "jogo" & Guid.NewGuid().ToString("N") & ".txt")
-        File.WriteAllLines(path, lines)
-        Return path
-    End Function
-
-    ''' <summary>
-    ''' The file's lines go through ImportarTxt as after its Abrir dialog: preview, delimiter, OK.
-    ''' </summary>
-    Private Shared Function Import(path As String, delimiter As RadioButton) As Func(Of Form, Boolean)
-        Return Function(f)
-                   Dim dialog = TryCast(f, ImportarTxt)
-                   If dialog Is Nothing Then Return False
-                   dialog.TextBoxPath.Text = path
-                   dialog.Carica10records(path)
-                   dialog.Controls.Find(delimiter.Name, True).OfType(Of RadioButton).Single().Checked = True
-                   dialog.AssegnaListView()
-                   dialog.ButtonOk.PerformClick()
-                   Return True
-               End Function
-    End Function
-
     <Fact>
     Public Sub CarregarJogo_ShowsTheCombinationsTheirCostAndNumbers()
-        Dim path = GameFile("1;2;3;4;5;6;7", "1;2;3;4;5;8;9", "1;2;10;11;12;13;14")
-        Dim gui As New Gui With {.Answer = Import(path, New RadioButton With {.Name = "RbPontoVirgula"})}
-        gui.Run(
+        Dim path = Gui.GameFile("1;2;3;4;5;6;7", "1;2;3;4;5;8;9", "1;2;10;11;12;13;14")
+        Dim user As New Gui With {.Answer = Gui.Import(path, "RbPontoVirgula")}
+        user.Run(
             Sub()
-                Dim main As New Inicio()
-                main.Show()
+                Dim main = Gui.StartMain()
                 main.MenuP_Abrir.PerformClick()
                 Assert.Equal("3", main.LabelCarregadas.Text)
                 Assert.Equal("7", main.LabelDezenasPorAposta.Text)
@@ -46,22 +21,20 @@ Public Class MainWindowTests
                 Assert.Equal(Color.Tomato, main.PanelDezenas.Controls("LabelDez14").BackColor)
                 Assert.Equal(Color.Bisque, main.PanelDezenas.Controls("LabelDez15").BackColor)
             End Sub)
-        Assert.Contains(gui.Messages, Function(m) m.StartsWith("Combinações carregadas corretamente: 3"))
+        Assert.Contains(user.Messages, Function(m) m.StartsWith("Combinações carregadas corretamente: 3"))
     End Sub
 
     <Fact>
     Public Sub Mudar_RecomputesTheCostAndTheNextStartReadsItBack()
-        Dim gui As New Gui With {.Answer = Function(f) Gui.TypeInInputBox(f, "5")}
-        gui.Run(
+        Dim user As New Gui With {.Answer = Function(f) Gui.TypeInInputBox(f, "5")}
+        user.Run(
             Sub()
-                Dim main As New Inicio()
-                main.Show()
+                Dim main = Gui.StartMain()
                 main.BMudarCustoAposta.PerformClick()
                 Assert.Equal("5.00", main.TextBoxCustoApostaSimples.Text)
                 main.Close()
                 DezPerAposta = 6 ' as at a new start, before any game is loaded
-                Dim again As New Inicio()
-                again.Show()
+                Dim again = Gui.StartMain()
                 Assert.Equal("5.00", again.TextBoxCustoApostaSimples.Text)
             End Sub)
     End Sub

@@ -4,8 +4,8 @@
 Public Class ResultadoTests
     <Fact>
     Public Sub Conferir_CountsTheHitsOfEachCombination()
-        Dim gui As New Gui()
-        gui.Run(
+        Dim user As New Gui()
+        user.Run(
             Sub()
                 ListaColonne.Clear()
                 Array.Clear(Risultato, 0, Risultato.Length)

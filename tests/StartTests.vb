@@ -6,14 +6,13 @@ Public Class StartTests
     <Fact>
     Public Sub Start_ShowsTheGridAndTheTrialPromptAndNoUpdate()
         Dim prompted As Boolean = False
-        Dim gui As New Gui With {.Answer = Function(f)
+        Dim user As New Gui With {.Answer = Function(f)
                                                prompted = prompted OrElse TypeOf f Is Ativar
                                                Return False
                                            End Function}
-        gui.Run(
+        user.Run(
             Sub()
-                Dim main As New Inicio()
-                main.Show()
+                Dim main = Gui.StartMain()
                 Gui.WaitFor(Function() prompted)
                 Assert.Equal(60, main.PanelDezenas.Controls.Count)
                 Assert.False(UsuarioAtivo)
@@ -23,19 +22,18 @@ Public Class StartTests
 
     <Fact>
     Public Sub Ativar_TheServiceRefusesAndTheProgramStaysUnactivated()
-        Dim gui As New Gui With {.Answer = Function(f)
+        Dim user As New Gui With {.Answer = Function(f)
                                                Dim dialog = TryCast(f, Ativar)
                                                If dialog Is Nothing Then Return False
                                                dialog.TextBoxSenha.Text = "qualquer senha"
                                                dialog.ButtonOk.PerformClick()
                                                Return True
                                            End Function}
-        gui.Run(
+        user.Run(
             Sub()
-                Dim main As New Inicio()
-                main.Show()
-                Gui.WaitFor(Function() gui.Messages.Count > 0)
-                Assert.Equal({"Senha não reconhecida!"}, gui.Messages)
+                Dim main = Gui.StartMain()
+                Gui.WaitFor(Function() user.Messages.Count > 0)
+                Assert.Equal({"Senha não reconhecida!"}, user.Messages)
                 Assert.False(UsuarioAtivo)
                 Assert.True(main.MenuP_Ativar.Available)
                 Assert.Equal(chaveNullValue, main.RegistroSenhaExiste())
