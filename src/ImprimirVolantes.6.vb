@@ -71,7 +71,7 @@ Partial Public Class ImprimirVolantes
             Exit Sub
         End Try
 fine:   'Imprimo i pallini del numjogo e delle bollinature in configurazione iniziale
-        Dim A As Rectangle = AssegnaRectNumJogoVirada(AssegnaNumJogoVirada)
+        Dim A As Rectangle = AssegnaRectNumJogoVirada(LunghColSkip)
         StampaSegno(e, A)
         If CBativarCotasVirada.Checked Then StampaCotasBolaoVirada(NUDcotasVirada.Value, e)
         ' The parts are joined in a fixed order: name and " - ", then the slip number, then the
@@ -236,9 +236,6 @@ fine:   'Imprimo i pallini del numjogo e delle bollinature in configurazione ini
         Dim R As New Rectangle(X, Y, TondoW, TondoH)
         Return R
     End Function
-    ''' <summary>
-    ''' Always 6, so a real slip always marks the first column of the game size row.
-    ''' </summary>
     Function AssegnaNumJogoVirada() As Byte
         Return 6
     End Function
@@ -363,7 +360,7 @@ fine:   'Imprimo i pallini del numjogo e delle bollinature in configurazione ini
             Exit Sub
         End Try
 fine:   'Imprimo i pallini del numjogo e delle bollinature in configurazione iniziale
-        Dim A As Rectangle = AssegnaRectNumJogoNovo3V(AssegnaNumJogoNovo3V)
+        Dim A As Rectangle = AssegnaRectNumJogoNovo3V(LunghColSkip)
         StampaSegno(e, A)
         If CBattivaTeimosinhaNovo3V.Checked Then
             Dim T As Byte = AssegnaTeimosinhaNovo3V()
@@ -474,7 +471,7 @@ fine:   'Imprimo i pallini del numjogo e delle bollinature in configurazione ini
     Private Sub NUDteimosinhaNovo3V_MouseEntra(sender As Object, e As EventArgs)
         PbTeimosinhaNovo3V.Visible = True
     End Sub
-    Private Sub PanelTeimosinhaNovo3V_MouseMove(sender As Object, e As MouseEventArgs) Handles PanelRBteimosinhaNovo3V.MouseMove
+    Private Sub PanelTeimosinhaNovo3V_MouseMove(sender As Object, e As MouseEventArgs) Handles PanelTeimosinhaNovo3V.MouseMove
         PbTeimosinhaNovo3V.Visible = True
     End Sub
     Private Sub NUDtraRigheNovo3V_MouseEntra(sender As Object, e As EventArgs)
@@ -557,9 +554,6 @@ fine:   'Imprimo i pallini del numjogo e delle bollinature in configurazione ini
         Dim R As New Rectangle(X, Y, TondoW, TondoH)
         Return R
     End Function
-    ''' <summary>
-    ''' Always 6, so a real slip always marks the first column of the game size row.
-    ''' </summary>
     Function AssegnaNumJogoNovo3V() As Byte
         Return 6
     End Function

@@ -72,9 +72,10 @@ Public Class Gui
     ''' a later tick.
     ''' </summary>
     Private Sub Look(sender As Object, e As EventArgs)
-        Seen.RemoveWhere(Function(f) Not f.Visible) ' a dialog that the program shows again is new
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Visible AndAlso f.Modal AndAlso Seen.Add(f) Then
+                ' a dialog that the program shows again is new then
+                AddHandler f.VisibleChanged, Sub() If Not f.Visible Then Seen.Remove(f)
                 Dim text As String = MessageText(f)
                 If text IsNot Nothing Then Messages.Add(text)
                 f.BeginInvoke(New Action(
@@ -110,12 +111,29 @@ Public Class Gui
                    Dim dialog = TryCast(f, ImportarTxt)
                    If dialog Is Nothing Then Return False
                    dialog.TextBoxPath.Text = path
+                   NomeJogo = IO.Path.GetFileName(path)
                    dialog.Carica10records(path)
                    dialog.Controls.Find(delimiter, True).OfType(Of RadioButton).Single().Checked = True
                    dialog.AssegnaListView()
                    dialog.ButtonOk.PerformClick()
                    Return True
                End Function
+    End Function
+
+    ''' <summary>
+    ''' Answers Mono's print dialog with OK, for all pages or, where given, a page range.
+    ''' </summary>
+    Public Shared Function PressPrint(f As Form, Optional fromPage As Integer = 0, Optional toPage As Integer = 0) As Boolean
+        If f.GetType().Name <> "DialogForm" OrElse f.Text <> "Print" Then Return False
+        If fromPage > 0 Then
+            Dim range = f.Controls.OfType(Of GroupBox).Single(Function(g) g.Text = "Print range")
+            range.Controls.OfType(Of RadioButton).Single(Function(r) r.Text = "Pa&ges").Checked = True
+            Dim boxes = range.Controls.OfType(Of TextBox).ToList()
+            boxes(0).Text = fromPage.ToString()
+            boxes(1).Text = toPage.ToString()
+        End If
+        f.Controls.OfType(Of Button).Single(Function(b) b.Text = "OK").PerformClick()
+        Return True
     End Function
 
     ''' <summary>Lets the message loop run until the condition holds, for at most 30 seconds.</summary>

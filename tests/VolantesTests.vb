@@ -1,0 +1,89 @@
+Imports System.Drawing.Printing
+
+''' <summary>
+''' Job 5: Imprimir > Volantes. The slips that Imprimir fechamento prints for a loaded game, on
+''' each of the four slip types, and the positions that Salvar keeps.
+''' </summary>
+Public Class VolantesTests
+    ''' <summary>The tabs in order, and the bets that one slip of each carries.</summary>
+    Private Shared ReadOnly Tipos As String() = {"Old", "Bolao", "Virada", "Novo3V"}
+    Private Shared ReadOnly Rows As String() = {"NUDprimaRiga", "NUDsecondoGruppo", "NUDterzoGruppo"}
+
+    Private Shared Function Marked(page As Bitmap, mark As Rectangle) As Boolean
+        Return page.GetPixel(mark.X + mark.Width \ 2, mark.Y + mark.Height \ 2).GetBrightness() < 0.5
+    End Function
+
+    ''' <summary>
+    ''' Every number of the slip's bets, in the rows of its groups, and the count of numbers of
+    ''' the bets (7 here, not 6) carry a mark.
+    ''' </summary>
+    Private Shared Function Faults(volantes As ImprimirVolantes, tipo As String, pages As PreviewPageInfo()) As List(Of String)
+        Dim found As New List(Of String)
+        Dim perSlip As Integer = If(tipo = "Bolao", 2, 3)
+        Dim expected As Integer = (ListaColonne.Count + perSlip - 1) \ perSlip
+        If pages.Length <> expected Then found.Add(tipo & ": " & pages.Length & " pages")
+        For p As Integer = 0 To Math.Min(pages.Length, expected) - 1
+            Dim page = DirectCast(pages(p).Image, Bitmap)
+            For k As Integer = 0 To perSlip - 1
+                Dim bet As Integer = p * perSlip + k
+                If bet >= ListaColonne.Count Then Exit For
+                Dim row As Integer = CType(volantes.Controls.Find(Rows(k) & tipo, True)(0), NumericUpDown).Value
+                For Each n As Byte In ListaColonne(bet).Colonna
+                    If Not Marked(page, CallByName(volantes, "AssegnaRect" & tipo, CallType.Method, n, row)) Then found.Add(tipo & ": number " & n)
+                Next
+            Next
+            If Not Marked(page, CallByName(volantes, "AssegnaRectNumJogo" & tipo, CallType.Method, CByte(7))) Then found.Add(tipo & ": count 7")
+            If Marked(page, CallByName(volantes, "AssegnaRectNumJogo" & tipo, CallType.Method, CByte(6))) Then found.Add(tipo & ": count 6")
+        Next
+        Return found
+    End Function
+
+    <Fact>
+    Public Sub ImprimirFechamento_MarksTheNumbersAndTheirCountOnEverySlipType()
+        Dim path = Gui.GameFile("1 2 3 4 5 6 7", "8 9 10 11 12 13 14", "54 55 56 57 58 59 60")
+        Dim import = Gui.Import(path, "RbEspaco")
+        Dim found As New List(Of String)
+        Dim user As New Gui()
+        user.Answer =
+            Function(f)
+                If import(f) OrElse Gui.PressPrint(f) Then Return True
+                Dim volantes = TryCast(f, ImprimirVolantes)
+                If volantes Is Nothing Then Return False
+                For tab As Integer = 0 To Tipos.Length - 1
+                    volantes.TabControlVolantes.SelectedIndex = tab
+                    Dim preview As New PreviewPrintController()
+                    volantes.PrintDocumentSistema.PrintController = preview
+                    volantes.MenuP_Imprimir_Proprieta.PerformClick()
+                    found.AddRange(Faults(volantes, Tipos(tab), preview.GetPreviewPageInfo()))
+                Next
+                volantes.Close()
+                Return True
+            End Function
+        user.Run(
+            Sub()
+                Dim main = Gui.StartMain()
+                main.MenuP_Abrir.PerformClick()
+                main.MenuP_Imprimir_Volantes.PerformClick()
+            End Sub)
+        Assert.Empty(found)
+    End Sub
+
+    <Fact>
+    Public Sub Salvar_KeepsThePositionsForTheNextOpening()
+        Dim user As New Gui()
+        user.Run(
+            Sub()
+                Dim volantes As New ImprimirVolantes()
+                volantes.Show()
+                volantes.NUDprimaRigaNovo3V.Value = 201.4D
+                volantes.NUDtraColonneOld.Value = 26.1D
+                volantes.MenuP_Salva_Salva.PerformClick()
+                volantes.Close()
+                Dim reopened As New ImprimirVolantes()
+                reopened.Show()
+                Assert.Equal(201.4D, reopened.NUDprimaRigaNovo3V.Value)
+                Assert.Equal(26.1D, reopened.NUDtraColonneOld.Value)
+            End Sub)
+        Assert.Equal({"Concluido!"}, user.Messages.Select(Function(m) m.Trim()))
+    End Sub
+End Class
