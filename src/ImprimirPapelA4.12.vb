@@ -58,8 +58,8 @@ Partial Public Class ImprimirPapelA4
         If CbImprimirNumeroVolanteA3.Checked Then e.Graphics.DrawString("100", New Font("Arial", TestoA3, FontStyle.Regular, UnitaMisuraTestoA3(e)), Brushes.Black, PosXRiquadroVermelhoA3 + MK(2), LinhaCabecalhoA3 + PosYRiquadroVermelhoA3)
         If CbImprimirNomeJogoA3.Checked Then e.Graphics.DrawString("Nome do jogo", New Font("Arial", TestoA3, FontStyle.Regular, UnitaMisuraTestoA3(e)), Brushes.Black, PosXRiquadroVermelhoA3 + MK(2), LinhaNomeJogoA3 + PosYRiquadroVermelhoA3)
         If Not RbVolantesFolhaA4A3_4.Checked Then
-            PanelImprimirNumerosDasApostas.Enabled = True
-            PanelImprimirApostasEmNumeros.Enabled = True
+            Panel5.Enabled = True
+            Panel6.Enabled = True
             If CbImprimirNumApostasA3.Checked And Not CbImprimirApostasEmNumerosA3.Checked Then e.Graphics.DrawString("100, 101, 102", New Font("Arial", TestoA3, FontStyle.Regular, UnitaMisuraTestoA3(e)), Brushes.Black, PosXRiquadroVermelhoA3 + MK(10), LinhaNumerosDasApostasA3 + PosYRiquadroVermelhoA3)
             If CbImprimirApostasEmNumerosA3.Checked And CbImprimirNumApostasA3.Checked Then
                 e.Graphics.DrawString("101- 01,02,03,04,05,06", New Font("Arial", TestoA3, FontStyle.Regular, UnitaMisuraTestoA3(e)), Brushes.Black, PosXRiquadroVermelhoA3 + MK(2), LinhaApostasEmNumerosA3 + PosYRiquadroVermelhoA3)
@@ -71,8 +71,8 @@ Partial Public Class ImprimirPapelA4
                 e.Graphics.DrawString("55,56,57,58,59,60", New Font("Arial", TestoA3, FontStyle.Regular, UnitaMisuraTestoA3(e)), Brushes.Black, PosXRiquadroVermelhoA3 + MK(2), LinhaApostasEmNumerosA3 + PosYRiquadroVermelhoA3 + MK(6))
             End If
         Else
-            PanelImprimirNumerosDasApostas.Enabled = False
-            PanelImprimirApostasEmNumeros.Enabled = False
+            Panel5.Enabled = False
+            Panel6.Enabled = False
         End If
     End Sub
     ''' <summary>
@@ -193,8 +193,8 @@ Partial Public Class ImprimirPapelA4
         ' The four-slip layout gives no room for the bet texts, so their option panels are
         ' disabled while it is selected.
         If Not RbVolantesFolhaA4A3_4.Checked Then
-            PanelImprimirNumerosDasApostas.Enabled = True
-            PanelImprimirApostasEmNumeros.Enabled = True
+            Panel5.Enabled = True
+            Panel6.Enabled = True
             If CbImprimirNumApostasA3.Checked And Not CbImprimirApostasEmNumerosA3.Checked Then
 
                 Dim Stringa As String = ""
@@ -223,8 +223,8 @@ Partial Public Class ImprimirPapelA4
                 Next
             End If
         Else
-            PanelImprimirNumerosDasApostas.Enabled = False
-            PanelImprimirApostasEmNumeros.Enabled = False
+            Panel5.Enabled = False
+            Panel6.Enabled = False
         End If
 
     End Function

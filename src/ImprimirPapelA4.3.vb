@@ -13,6 +13,10 @@ Partial Public Class ImprimirPapelA4
         ' Stays ahead of the RbVolantesFolhaA4Vir_1 test below, which picks K and the sheet
         ' layout.
         LeggeRegistro()
+        For Each Barra As ToolBar In PrintPreviewDialogA4.Controls.OfType(Of ToolBar)()
+            AddHandler Barra.ButtonClick, AddressOf RidaStampante
+            AddHandler PrintPreviewDialogA4.VisibleChanged, AddressOf RidaStampante
+        Next
 
         ' If this changes the index, SelectedIndexChanged runs and checks the matching
         ' RBAtivarVolante button.
@@ -31,6 +35,20 @@ Partial Public Class ImprimirPapelA4
             DimFoglioVir_4V()
         End If
 
+    End Sub
+    ''' <summary>
+    ''' Only Mono's preview window has a ToolBar (.NET's has a ToolStrip), and only it prints,
+    ''' instead of showing, a document whose controller shows a status dialog, leaves its own
+    ''' controller on the document, and has a print button that does not print. So there the
+    ''' document gets a plain controller as the preview opens and closes, and that button (Tag 0)
+    ''' prints it.
+    ''' </summary>
+    Private Sub RidaStampante(sender As Object, e As EventArgs)
+        Dim Documento As Printing.PrintDocument = PrintPreviewDialogA4.Document
+        If Documento Is Nothing Then Exit Sub
+        Documento.PrintController = New Printing.StandardPrintController()
+        Dim Bottone = TryCast(e, ToolBarButtonClickEventArgs)
+        If Bottone IsNot Nothing AndAlso Equals(Bottone.Button.Tag, 0) Then Documento.Print()
     End Sub
     Private Sub ButtonFechar_Click(sender As Object, e As EventArgs) Handles ButtonFechar.Click
         Me.Close()
@@ -76,7 +94,7 @@ Partial Public Class ImprimirPapelA4
             RBAtivarVolanteCom.Checked = True
             RBAtivarVolanteVir.Checked = False
             RBAtivarVolanteA3.Checked = False
-        ElseIf TabControl1.SelectedTab.Name = "TabPageVolanteVir" Then
+        ElseIf TabControl1.SelectedTab.Name = "TabPageVolanteVirada" Then
             RBAtivarVolanteCom.Checked = False
             RBAtivarVolanteVir.Checked = True
             RBAtivarVolanteA3.Checked = False

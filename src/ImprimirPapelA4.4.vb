@@ -75,6 +75,7 @@ Partial Public Class ImprimirPapelA4
             NudLinhaG3A3.Value = CDec(rk.GetValue("NudLinhaG3A3", NudLinhaG3A3.Value))
             NudLinhaNumJogoA3.Value = CDec(rk.GetValue("NudLinhaNumJogoA3", NudLinhaNumJogoA3.Value))
             NudLinhaSurpresinhaA3.Value = CDec(rk.GetValue("NudLinhaSurpresinhaA3", NudLinhaSurpresinhaA3.Value))
+            NudLinhaTeimosinhaA3.Value = CDec(rk.GetValue("NudLinhaTeimosinhaA3", NudLinhaTeimosinhaA3.Value))
             NudLinhaCotasA3.Value = CDec(rk.GetValue("NudLinhaCotasA3", NudLinhaCotasA3.Value))
             NudEspacamentoCotasA3.Value = CDec(rk.GetValue("NudEspacamentoCotasA3", NudEspacamentoCotasA3.Value))
             NudColunasSxDezenasA3.Value = CDec(rk.GetValue("NudColunasSxDezenasA3", NudColunasSxDezenasA3.Value))
@@ -225,6 +226,7 @@ Partial Public Class ImprimirPapelA4
             rk.SetValue("NudLinhaG3A3", NudLinhaG3A3.Value)
             rk.SetValue("NudLinhaNumJogoA3", NudLinhaNumJogoA3.Value)
             rk.SetValue("NudLinhaSurpresinhaA3", NudLinhaSurpresinhaA3.Value)
+            rk.SetValue("NudLinhaTeimosinhaA3", NudLinhaTeimosinhaA3.Value)
             rk.SetValue("NudLinhaCotasA3", NudLinhaCotasA3.Value)
             rk.SetValue("NudEspacamentoCotasA3", NudEspacamentoCotasA3.Value)
             rk.SetValue("NudColunasSxDezenasA3", NudColunasSxDezenasA3.Value)
@@ -363,14 +365,6 @@ Partial Public Class ImprimirPapelA4
         End If
     End Sub
     Private Sub MenuP_Imprimir_Proprieta_Click(sender As Object, e As EventArgs) Handles MenuP_Imprimir_Proprieta.Click
-        ' These counters are reset before every run, so a second print or preview starts from the
-        ' first combination again.
-        NumeroPaginaCom = 1
-        NumeroPaginaA3 = 1
-        IncVolanteVir = 0
-        IncVolanteCom = 0
-
-
         PrintDocumentSistemaA4.DefaultPageSettings.Margins.Bottom = 0
         PrintDocumentSistemaA4.DefaultPageSettings.Margins.Top = 0
         PrintDocumentSistemaA4.DefaultPageSettings.Margins.Left = 0
@@ -386,7 +380,6 @@ Partial Public Class ImprimirPapelA4
         PrintDialogA4.PrintToFile = False
         ' NumVolPaginaAtiva is the number of ListaColonne entries per printed page: the slips per
         ' sheet times 2 for Com, and times 3 for Vir and A3.
-        Dim NumVolPaginaAtiva As Integer
         If RBAtivarVolanteCom.Checked Then
             NumVolPaginaAtiva = NumVolCom() * 2
         ElseIf RBAtivarVolanteVir.Checked Then
@@ -421,30 +414,8 @@ Partial Public Class ImprimirPapelA4
                 Else
                     PrintDocumentSistemaA4.DefaultPageSettings.PaperSize = New PaperSize("Volantes", 826, 1169)
                 End If
-                If PrintDialogA4.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.SomePages Then
-                    ' The first entry to print is (FromPage - 1) * NumVolPaginaAtiva. For example,
-                    ' starting at page 3 with 12 per page skips 24 entries. All three layouts'
-                    ' offsets are set, so whichever layout is active finds its counter ready.
-                    IncApostaCom = PrintDialogA4.PrinterSettings.FromPage * NumVolPaginaAtiva - NumVolPaginaAtiva
-                    ' The page number starts at FromPage, so page numbers printed on the slips
-                    ' match the chosen range.
-                    NumeroPaginaCom = PrintDialogA4.PrinterSettings.FromPage
-                    IncApostaVir = PrintDialogA4.PrinterSettings.FromPage * NumVolPaginaAtiva - NumVolPaginaAtiva
-                    NumeroPaginaVir = PrintDialogA4.PrinterSettings.FromPage
-
-                    IncApostaA3 = PrintDialogA4.PrinterSettings.FromPage * NumVolPaginaAtiva - NumVolPaginaAtiva
-                    NumeroPaginaA3 = PrintDialogA4.PrinterSettings.FromPage
-
-
-                Else
-                    ' Printing all pages starts from the first combination.
-                    IncApostaCom = 0
-                    IncApostaVir = 0
-                    IncApostaA3 = 0
-
-                End If
-                ' Preview runs the same PrintPage handler as a real print, so both use the offsets
-                ' set above.
+                ' Preview runs the same PrintPage handler as a real print, and each run begins at
+                ' BeginPrint, so the preview's print button prints what the preview shows.
                 If MenuP_Imprimir_Visualizar.Checked Then
                     PrintPreviewDialogA4.Document = PrintDocumentSistemaA4
                     PrintPreviewDialogA4.ShowDialog()
@@ -454,6 +425,42 @@ Partial Public Class ImprimirPapelA4
             Else
                 MsgBox("Não tem combinaçoes para imprimir..", vbExclamation)
             End If
+        End If
+    End Sub
+
+    Private NumVolPaginaAtiva As Integer
+
+    ''' <summary>
+    ''' Every print run, the preview's and the one that its print button starts alike, sets the
+    ''' counters afresh, so that it starts from the first slip of the chosen pages.
+    ''' </summary>
+    Private Sub PrintDocumentSistemaA4_BeginPrint(sender As Object, e As PrintEventArgs) Handles PrintDocumentSistemaA4.BeginPrint
+        NumeroPaginaCom = 1
+        NumeroPaginaA3 = 1
+        IncVolanteVir = 0
+        IncVolanteCom = 0
+        IncVolanteA3 = 0
+        If PrintDialogA4.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.SomePages Then
+            ' The first entry to print is (FromPage - 1) * NumVolPaginaAtiva. For example,
+            ' starting at page 3 with 12 per page skips 24 entries. All three layouts'
+            ' offsets are set, so whichever layout is active finds its counter ready.
+            IncApostaCom = PrintDialogA4.PrinterSettings.FromPage * NumVolPaginaAtiva - NumVolPaginaAtiva
+            ' The page number starts at FromPage, so page numbers printed on the slips
+            ' match the chosen range.
+            NumeroPaginaCom = PrintDialogA4.PrinterSettings.FromPage
+            IncApostaVir = PrintDialogA4.PrinterSettings.FromPage * NumVolPaginaAtiva - NumVolPaginaAtiva
+            NumeroPaginaVir = PrintDialogA4.PrinterSettings.FromPage
+
+            IncApostaA3 = PrintDialogA4.PrinterSettings.FromPage * NumVolPaginaAtiva - NumVolPaginaAtiva
+            NumeroPaginaA3 = PrintDialogA4.PrinterSettings.FromPage
+
+
+        Else
+            ' Printing all pages starts from the first combination.
+            IncApostaCom = 0
+            IncApostaVir = 0
+            IncApostaA3 = 0
+
         End If
     End Sub
 

@@ -7,7 +7,7 @@ Partial Public Class ImprimirPapelA4
     ''' Every offset is added to PosX/PosY, so the whole set of marks moves with the slip's origin
     ''' on the page.
     ''' </summary>
-    Public Sub DisegnaRiferimentiCom(ByVal e As PrintPageEventArgs, ByVal PosX As Integer, ByVal PosY As Integer)
+    Public Sub DisegnaRiferimentiCom(ByVal e As Object, ByVal PosX As Integer, ByVal PosY As Integer)
         ' Top marks sit at -1, 0, +1 and +3 column steps from the first number column, each
         ' shifted left by SpostaMarcaCom. No mark is drawn at +2.
         e.Graphics.FillRectangle(Brushes.Black, PosX + PrimaColonnaSxDezenasCom - TraColonneDezenasCom - SpostaMarcaCom, PosY + LinhaRifTopCom, MarcaRifTopWCom, MarcaRifTopHCom)

@@ -1,7 +1,7 @@
 Partial Public Class ImprimirPapelA4
     Inherits System.Windows.Forms.Form
 
-    Public Sub DisegnaTestVir(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal PosX As Integer, ByVal PosY As Integer)
+    Public Sub DisegnaTestVir(ByVal e As Object, ByVal PosX As Integer, ByVal PosY As Integer)
         Dim i As Byte
         Dim j As Byte
         Dim Col(2) As TipoCol

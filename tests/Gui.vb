@@ -80,7 +80,12 @@ Public Class Gui
                 If text IsNot Nothing Then Messages.Add(text)
                 f.BeginInvoke(New Action(
                     Sub()
-                        If Not Answer(f) Then f.DialogResult = If(text IsNot Nothing, DialogResult.OK, DialogResult.Cancel)
+                        Try
+                            If Not Answer(f) Then f.DialogResult = If(text IsNot Nothing, DialogResult.OK, DialogResult.Cancel)
+                        Catch ex As Exception
+                            Messages.Add("the answer failed: " & ex.ToString())
+                            f.Close()
+                        End Try
                     End Sub))
             End If
         Next

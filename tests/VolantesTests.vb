@@ -70,20 +70,29 @@ Public Class VolantesTests
 
     <Fact>
     Public Sub Salvar_KeepsThePositionsForTheNextOpening()
+        Dim reopened As ImprimirVolantes = Nothing, positions As Decimal() = Nothing
         Dim user As New Gui()
+        user.Answer =
+            Function(f)
+                Dim volantes = TryCast(f, ImprimirVolantes)
+                If volantes Is Nothing Then Return False
+                If reopened Is Nothing Then
+                    volantes.NUDprimaRigaNovo3V.Value = 201.4D
+                    volantes.NUDtraColonneOld.Value = 26.1D
+                    volantes.MenuP_Salva_Salva.PerformClick()
+                Else
+                    positions = {volantes.NUDprimaRigaNovo3V.Value, volantes.NUDtraColonneOld.Value}
+                End If
+                volantes.Close()
+                Return True
+            End Function
         user.Run(
             Sub()
-                Dim volantes As New ImprimirVolantes()
-                volantes.Show()
-                volantes.NUDprimaRigaNovo3V.Value = 201.4D
-                volantes.NUDtraColonneOld.Value = 26.1D
-                volantes.MenuP_Salva_Salva.PerformClick()
-                volantes.Close()
-                Dim reopened As New ImprimirVolantes()
-                reopened.Show()
-                Assert.Equal(201.4D, reopened.NUDprimaRigaNovo3V.Value)
-                Assert.Equal(26.1D, reopened.NUDtraColonneOld.Value)
+                Call New ImprimirVolantes().ShowDialog()
+                reopened = New ImprimirVolantes()
+                reopened.ShowDialog()
             End Sub)
         Assert.Equal({"Concluido!"}, user.Messages.Select(Function(m) m.Trim()))
+        Assert.Equal({201.4D, 26.1D}, positions)
     End Sub
 End Class

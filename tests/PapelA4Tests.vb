@@ -1,0 +1,122 @@
+Imports System.Drawing.Printing
+Imports System.Reflection
+
+''' <summary>
+''' Job 6: Imprimir > Papel A4. The sheets that Imprimir fechamento prints for a loaded game (Com
+''' layout, slips of two bets, up to four a sheet), a second run as the preview window's print
+''' button starts it, and the measures that Salvar medidas keeps.
+''' </summary>
+Public Class PapelA4Tests
+    Private Shared Function Measure(a4 As ImprimirPapelA4, name As String) As Single
+        Return CSng(GetType(ImprimirPapelA4).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(a4))
+    End Function
+
+    ''' <summary>The colour at a point given in millimetres, as the sheet is drawn.</summary>
+    Private Shared Function At(page As Bitmap, x As Single, y As Single) As Color
+        Dim scale As Single = page.HorizontalResolution / 25.4F
+        Return page.GetPixel(CInt(x * scale), CInt(y * scale))
+    End Function
+
+    Private Shared Function Red(page As Bitmap, x As Single, y As Single) As Boolean
+        Dim scale As Single = page.HorizontalResolution / 25.4F
+        For dx As Integer = -1 To 1
+            For dy As Integer = -1 To 1
+                Dim c = page.GetPixel(CInt(x * scale) + dx, CInt(y * scale) + dy)
+                If c.R > 150 AndAlso c.G < 130 AndAlso c.B < 130 Then Return True
+            Next
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Slip p (from 1) of the sheet lies at 20 + its column's widths, 2 + its row's heights
+    ''' (millimetres); each carries the cut lines of its frame, both its bets in the two grids, and
+    ''' the count of numbers.
+    ''' </summary>
+    Private Shared Function Faults(a4 As ImprimirPapelA4, pages As PreviewPageInfo()) As List(Of String)
+        Dim found As New List(Of String)
+        If pages.Length <> 1 Then found.Add(pages.Length & " pages")
+        Dim page = DirectCast(pages(0).Image, Bitmap)
+        Dim w As Single = Measure(a4, "VolanteWCom"), h As Single = Measure(a4, "VolanteHCom")
+        Dim rows = {CInt(Measure(a4, "PrimaRigaTopDezenasG1Com")), CInt(Measure(a4, "PrimaRigaTopDezenasG2Com"))}
+        For p As Integer = 1 To 2
+            Dim x As Integer = CInt(20 + ((p - 1) Mod 2) * w), y As Integer = CInt(2 + ((p - 1) \ 2) * h)
+            If Not Red(page, x + w / 2, y) OrElse Not Red(page, x, y + h / 2) Then found.Add("slip " & p & ": cut lines")
+            For b As Integer = 0 To 1
+                Dim bet As Integer = (p - 1) * 2 + b
+                If bet >= ListaColonne.Count Then Exit For
+                For Each n As Byte In ListaColonne(bet).Colonna
+                    Dim mark As RectangleF = a4.AssegnaRectCom(n, rows(b), x, y)
+                    If At(page, mark.X + mark.Width / 2, mark.Y + mark.Height / 2).GetBrightness() > 0.5 Then found.Add("slip " & p & ": number " & n)
+                Next
+            Next
+            Dim count As RectangleF = a4.AssegnaRectNumJogoCom(6, x, y)
+            If At(page, count.X + count.Width / 2, count.Y + count.Height / 2).GetBrightness() > 0.5 Then found.Add("slip " & p & ": count")
+        Next
+        Return found
+    End Function
+
+    <Fact>
+    Public Sub ImprimirFechamento_MarksTheNumbersAndCutsEachSlip()
+        Dim path = Gui.GameFile("1 2 3 4 5 6", "11 22 33 44 55 60", "7 17 27 37 47 57")
+        Dim import = Gui.Import(path, "RbEspaco")
+        Dim printed As New List(Of String), again As New List(Of String)
+        Dim user As New Gui()
+        user.Answer =
+            Function(f)
+                If import(f) OrElse Gui.PressPrint(f) Then Return True
+                Dim a4 = TryCast(f, ImprimirPapelA4)
+                If a4 Is Nothing Then Return False
+                a4.RbVolantesFolhaCom_4.Checked = True
+                a4.MenuP_Imprimir_Visualizar.Checked = False
+                Dim preview As New PreviewPrintController()
+                a4.PrintDocumentSistemaA4.PrintController = preview
+                a4.MenuP_Imprimir_Proprieta.PerformClick()
+                printed = Faults(a4, preview.GetPreviewPageInfo())
+                ' the preview window's print button prints its document again
+                preview = New PreviewPrintController()
+                a4.PrintDocumentSistemaA4.PrintController = preview
+                a4.PrintDocumentSistemaA4.Print()
+                again = Faults(a4, preview.GetPreviewPageInfo())
+                a4.Close()
+                Return True
+            End Function
+        user.Run(
+            Sub()
+                Dim main = Gui.StartMain()
+                main.MenuP_Abrir.PerformClick()
+                main.MenuP_Imprimir_PapelA4.PerformClick()
+            End Sub)
+        Assert.Empty(printed)
+        Assert.Empty(again)
+    End Sub
+
+    <Fact>
+    Public Sub SalvarMedidas_KeepsTheMeasuresForTheNextOpening()
+        Dim reopened As ImprimirPapelA4 = Nothing, measures As Decimal() = Nothing
+        Dim user As New Gui()
+        user.Answer =
+            Function(f)
+                Dim a4 = TryCast(f, ImprimirPapelA4)
+                If a4 Is Nothing Then Return False
+                If reopened Is Nothing Then
+                    a4.NudLinhaTeimosinhaA3.Value = 111.5D
+                    a4.NudTopoVir.Value = 7.5D
+                    a4.RbVolantesFolhaA4A3_2.Checked = True
+                    a4.MenuP_Salvar_Salvar.PerformClick()
+                Else
+                    measures = {a4.NudLinhaTeimosinhaA3.Value, a4.NudTopoVir.Value, If(a4.RbVolantesFolhaA4A3_2.Checked, 2D, 0D)}
+                End If
+                a4.Close()
+                Return True
+            End Function
+        user.Run(
+            Sub()
+                Call New ImprimirPapelA4().ShowDialog()
+                reopened = New ImprimirPapelA4()
+                reopened.ShowDialog()
+            End Sub)
+        Assert.Equal({"Medidas salvas!"}, user.Messages)
+        Assert.Equal({111.5D, 7.5D, 2D}, measures)
+    End Sub
+End Class
