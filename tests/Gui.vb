@@ -141,6 +141,34 @@ Public Class Gui
         Return True
     End Function
 
+    ''' <summary>Starts the main window, loads the game (Carregar jogo), then opens the menu item.</summary>
+    Public Shared Sub LoadAndOpen(menu As Func(Of Inicio, ToolStripMenuItem))
+        Dim main = StartMain()
+        main.MenuP_Abrir.PerformClick()
+        menu(main).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Opens a new window T as the program does (modal), where change sets and saves it, and closes
+    ''' it; then opens another T and answers what read finds in it.
+    ''' </summary>
+    Public Function Reopen(Of T As {Form, New})(change As Action(Of T), read As Func(Of T, Decimal())) As Decimal()
+        Dim found As Decimal() = Nothing, second As Boolean = False
+        Answer = Function(f)
+                     Dim window = TryCast(f, T)
+                     If window Is Nothing Then Return False
+                     If second Then found = read(window) Else change(window)
+                     window.Close()
+                     Return True
+                 End Function
+        Run(Sub()
+                Call New T().ShowDialog()
+                second = True
+                Call New T().ShowDialog()
+            End Sub)
+        Return found
+    End Function
+
     ''' <summary>Lets the message loop run until the condition holds, for at most 30 seconds.</summary>
     Public Shared Sub WaitFor(condition As Func(Of Boolean))
         Dim limit = DateTime.Now.AddSeconds(30)

@@ -39,12 +39,7 @@ Public Class OnlineTests
                 End If
                 Return True
             End Function
-        user.Run(
-            Sub()
-                Dim main = Gui.StartMain()
-                main.MenuP_Abrir.PerformClick()
-                main.MenuP_Imprimir_Online.PerformClick()
-            End Sub)
+        user.Run(Sub() Gui.LoadAndOpen(Function(main) main.MenuP_Imprimir_Online))
         Assert.Contains("3 apostas salvas. A última foi a número 3", user.Messages)
         Assert.Equal("""01 02 03 04 05 06 07 | teimosinha 2\n08 09 10 11 12 13 14 | teimosinha 2\n54 55 56 57 58 59 60 | teimosinha 2""", cart)
     End Sub

@@ -81,41 +81,22 @@ Public Class PapelA4Tests
                 a4.Close()
                 Return True
             End Function
-        user.Run(
-            Sub()
-                Dim main = Gui.StartMain()
-                main.MenuP_Abrir.PerformClick()
-                main.MenuP_Imprimir_PapelA4.PerformClick()
-            End Sub)
+        user.Run(Sub() Gui.LoadAndOpen(Function(main) main.MenuP_Imprimir_PapelA4))
         Assert.Empty(printed)
         Assert.Empty(again)
     End Sub
 
     <Fact>
     Public Sub SalvarMedidas_KeepsTheMeasuresForTheNextOpening()
-        Dim reopened As ImprimirPapelA4 = Nothing, measures As Decimal() = Nothing
         Dim user As New Gui()
-        user.Answer =
-            Function(f)
-                Dim a4 = TryCast(f, ImprimirPapelA4)
-                If a4 Is Nothing Then Return False
-                If reopened Is Nothing Then
-                    a4.NudLinhaTeimosinhaA3.Value = 111.5D
-                    a4.NudTopoVir.Value = 7.5D
-                    a4.RbVolantesFolhaA4A3_2.Checked = True
-                    a4.MenuP_Salvar_Salvar.PerformClick()
-                Else
-                    measures = {a4.NudLinhaTeimosinhaA3.Value, a4.NudTopoVir.Value, If(a4.RbVolantesFolhaA4A3_2.Checked, 2D, 0D)}
-                End If
-                a4.Close()
-                Return True
-            End Function
-        user.Run(
-            Sub()
-                Call New ImprimirPapelA4().ShowDialog()
-                reopened = New ImprimirPapelA4()
-                reopened.ShowDialog()
-            End Sub)
+        Dim measures = user.Reopen(Of ImprimirPapelA4)(
+            Sub(a4)
+                a4.NudLinhaTeimosinhaA3.Value = 111.5D
+                a4.NudTopoVir.Value = 7.5D
+                a4.RbVolantesFolhaA4A3_2.Checked = True
+                a4.MenuP_Salvar_Salvar.PerformClick()
+            End Sub,
+            Function(a4) {a4.NudLinhaTeimosinhaA3.Value, a4.NudTopoVir.Value, If(a4.RbVolantesFolhaA4A3_2.Checked, 2D, 0D)})
         Assert.Equal({"Medidas salvas!"}, user.Messages)
         Assert.Equal({111.5D, 7.5D, 2D}, measures)
     End Sub

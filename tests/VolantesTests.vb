@@ -59,39 +59,20 @@ Public Class VolantesTests
                 volantes.Close()
                 Return True
             End Function
-        user.Run(
-            Sub()
-                Dim main = Gui.StartMain()
-                main.MenuP_Abrir.PerformClick()
-                main.MenuP_Imprimir_Volantes.PerformClick()
-            End Sub)
+        user.Run(Sub() Gui.LoadAndOpen(Function(main) main.MenuP_Imprimir_Volantes))
         Assert.Empty(found)
     End Sub
 
     <Fact>
     Public Sub Salvar_KeepsThePositionsForTheNextOpening()
-        Dim reopened As ImprimirVolantes = Nothing, positions As Decimal() = Nothing
         Dim user As New Gui()
-        user.Answer =
-            Function(f)
-                Dim volantes = TryCast(f, ImprimirVolantes)
-                If volantes Is Nothing Then Return False
-                If reopened Is Nothing Then
-                    volantes.NUDprimaRigaNovo3V.Value = 201.4D
-                    volantes.NUDtraColonneOld.Value = 26.1D
-                    volantes.MenuP_Salva_Salva.PerformClick()
-                Else
-                    positions = {volantes.NUDprimaRigaNovo3V.Value, volantes.NUDtraColonneOld.Value}
-                End If
-                volantes.Close()
-                Return True
-            End Function
-        user.Run(
-            Sub()
-                Call New ImprimirVolantes().ShowDialog()
-                reopened = New ImprimirVolantes()
-                reopened.ShowDialog()
-            End Sub)
+        Dim positions = user.Reopen(Of ImprimirVolantes)(
+            Sub(volantes)
+                volantes.NUDprimaRigaNovo3V.Value = 201.4D
+                volantes.NUDtraColonneOld.Value = 26.1D
+                volantes.MenuP_Salva_Salva.PerformClick()
+            End Sub,
+            Function(volantes) {volantes.NUDprimaRigaNovo3V.Value, volantes.NUDtraColonneOld.Value})
         Assert.Equal({"Concluido!"}, user.Messages.Select(Function(m) m.Trim()))
         Assert.Equal({201.4D, 26.1D}, positions)
     End Sub
