@@ -24,18 +24,13 @@ Namespace Microsoft.Web.WebView2.Core
         Public Property IsScriptEnabled As Boolean = True
     End Class
 
+    ''' <summary>NavegadorWv reads nothing of the two event arguments.</summary>
     Public Class CoreWebView2NavigationCompletedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property IsSuccess As Boolean
-
-        Friend Sub New(isSuccess As Boolean)
-            Me.IsSuccess = isSuccess
-        End Sub
     End Class
 
     Public Class CoreWebView2SourceChangedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property IsNewDocument As Boolean = True
     End Class
 
     ''' <summary>

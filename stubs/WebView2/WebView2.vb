@@ -83,17 +83,16 @@ Namespace Microsoft.Web.WebView2.WinForms
             Dim browser As CoreWebView2 = _CoreWebView2
             Task.Run(
                 Sub()
-                    Dim success As Boolean = True
                     Try
                         navigation(browser)
                     Catch ex As Exception
-                        success = False
+                        ' a failed navigation completes too, as in WebView2
                     End Try
                     Ui.Post(
                         Sub()
                             If IsDisposed Then Return
                             If newSource Then RaiseEvent SourceChanged(Me, New CoreWebView2SourceChangedEventArgs())
-                            RaiseEvent NavigationCompleted(Me, New CoreWebView2NavigationCompletedEventArgs(success))
+                            RaiseEvent NavigationCompleted(Me, New CoreWebView2NavigationCompletedEventArgs())
                         End Sub, Nothing)
                 End Sub)
         End Sub
