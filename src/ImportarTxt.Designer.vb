@@ -197,7 +197,6 @@ Partial Class ImportarTxt
         'ButtonOk
         '
         Me.ButtonOk.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.ButtonOk.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.ButtonOk.Location = New System.Drawing.Point(377, 398)
         Me.ButtonOk.Name = "ButtonOk"
         Me.ButtonOk.Size = New System.Drawing.Size(75, 23)

@@ -88,7 +88,7 @@ Public Class Resultado
     End Sub
 
     Private Sub ButtonFechar_Click(sender As Object, e As EventArgs) Handles ButtonFechar.Click
-        Dispose()
+        Close()
     End Sub
 
     Private Sub ButtonConferirRisultato_Click(sender As Object, e As EventArgs) Handles ButtonConferirRisultato.Click

@@ -7,7 +7,24 @@ Public Class MainWindowTests
     <Fact>
     Public Sub CarregarJogo_ShowsTheCombinationsTheirCostAndNumbers()
         Dim path = Gui.GameFile("1;2;3;4;5;6;7", "1;2;3;4;5;8;9", "1;2;10;11;12;13;14")
-        Dim user As New Gui With {.Answer = Gui.Import(path, "RbPontoVirgula")}
+        Dim import = Gui.Import(path, "RbPontoVirgula")
+        Dim stayedOpen As Boolean = False
+        Dim user As New Gui()
+        ' Ok first with a file that is not there: the dialog stays open for another attempt.
+        user.Answer = Function(f)
+                          Dim dialog = TryCast(f, ImportarTxt)
+                          If dialog Is Nothing OrElse user.Messages.Count > 0 Then Return import(f)
+                          dialog.TextBoxPath.Text = path & ".ausente"
+                          dialog.ButtonOk.PerformClick()
+                          Dim later As New Timer With {.Interval = 300}
+                          AddHandler later.Tick, Sub()
+                                                     later.Dispose()
+                                                     stayedOpen = dialog.Visible
+                                                     If stayedOpen Then import(dialog)
+                                                 End Sub
+                          later.Start()
+                          Return True
+                      End Function
         user.Run(
             Sub()
                 Dim main = Gui.StartMain()
@@ -21,6 +38,8 @@ Public Class MainWindowTests
                 Assert.Equal(Color.Tomato, main.PanelDezenas.Controls("LabelDez14").BackColor)
                 Assert.Equal(Color.Bisque, main.PanelDezenas.Controls("LabelDez15").BackColor)
             End Sub)
+        Assert.Equal("Arquivo não encontrado!", user.Messages(0))
+        Assert.True(stayedOpen)
         Assert.Contains(user.Messages, Function(m) m.StartsWith("Combinações carregadas corretamente: 3"))
     End Sub
 
