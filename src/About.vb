@@ -7,11 +7,11 @@ Public Class About
     Private Sub LinkLabelHome_Click(sender As Object, e As EventArgs) Handles LinkLabelHome.Click
         ' Both links open in the default browser. The label shows its own text, so changing that
         ' text does not change the address opened here.
-        System.Diagnostics.Process.Start("https://www.telmetec.com")
+        ApriLink("https://www.telmetec.com")
     End Sub
     '//Contato
     Private Sub LinkLabelContatto_Click(sender As Object, e As EventArgs) Handles LinkLabelContatto.Click
-        System.Diagnostics.Process.Start("https://www.telmetec.com/lfh/Contato.aspx")
+        ApriLink("https://www.telmetec.com/lfh/Contato.aspx")
     End Sub
     '//Button Fechar
     Private Sub ButtonFechar_Click(sender As Object, e As EventArgs) Handles ButtonFechar.Click

@@ -7,6 +7,6 @@ Public Class FormBaixarEdge
     Private Sub LinkLabelBaixarEdge_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelBaixarEdge.LinkClicked
         ' The label's own text is the address opened, so editing that text changes the download
         ' target.
-        System.Diagnostics.Process.Start(LinkLabelBaixarEdge.Text)
+        ApriLink(LinkLabelBaixarEdge.Text)
     End Sub
 End Class

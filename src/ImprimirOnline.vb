@@ -10,7 +10,7 @@ Public Class ImprimirOnline
     End Sub
 
     Private Sub LinkLabelEdge_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelEdge.LinkClicked
-        System.Diagnostics.Process.Start("https://www.microsoftedgeinsider.com/pt-br/download")
+        ApriLink("https://www.microsoftedgeinsider.com/pt-br/download")
     End Sub
 #End Region
 

@@ -441,7 +441,7 @@ Fine:
     End Sub
 
     Private Sub LinkLabelTelmetec_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabelTelmetec.LinkClicked
-        Process.Start("https://www.telmetec.example")
+        ApriLink("https://www.telmetec.example")
     End Sub
 
     Private Sub MenuP_About_Click(sender As Object, e As EventArgs) Handles MenuP_About.Click

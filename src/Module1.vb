@@ -146,4 +146,16 @@ Module Module1
         Return IsOk
     End Function
 
+    ''' <summary>
+    ''' Opens the address in the default browser. Off Windows it goes through the desktop's opener
+    ''' xdg-open, because Mono's Process.Start of an address looks for a program of that name.
+    ''' </summary>
+    Sub ApriLink(Indirizzo As String)
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then
+            Process.Start(Indirizzo)
+        Else
+            Process.Start("xdg-open", Indirizzo)
+        End If
+    End Sub
+
 End Module
