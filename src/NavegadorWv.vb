@@ -97,7 +97,7 @@ Public Class NavegadorWv
     Private Sub NUDapostaInicio_ValueChanged(sender As Object, e As EventArgs) Handles NUDapostaInicio.ValueChanged
         If NUDapostaInicio.Value > NUDapostaFim.Value Then
             If NUDapostaFim.Value < NUDapostaFim.Maximum Then
-                NUDapostaFim.Value = NUDapostaInicio.Value + 1
+                NUDapostaFim.Value = NUDapostaInicio.Value
             Else
                 NUDapostaInicio.Value = NUDapostaFim.Maximum
             End If
@@ -111,7 +111,7 @@ Public Class NavegadorWv
             If NUDapostaInicio.Value = 1 Then
                 NUDapostaFim.Value = 1
             Else
-                NUDapostaInicio.Value = NUDapostaFim.Value - 1
+                NUDapostaInicio.Value = NUDapostaFim.Value
             End If
         End If
     End Sub

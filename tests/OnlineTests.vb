@@ -10,6 +10,7 @@ Public Class OnlineTests
         Dim import = Gui.Import(path, "RbEspaco")
         Dim navegador As NavegadorWv = Nothing
         Dim cart As String = Nothing
+        Dim ranges As New List(Of String)
         Dim user As New Gui()
         Dim readCartAndClose =
             Async Sub()
@@ -23,6 +24,13 @@ Public Class OnlineTests
                     DirectCast(f, ImprimirOnline).ButtonContinuar.PerformClick()
                 ElseIf TypeOf f Is NavegadorWv Then
                     navegador = f
+                    ' The range arrows at their ends: fim lowered, início raised to its maximum,
+                    ' then fim lowered to 1.
+                    navegador.NUDapostaFim.Value = 2
+                    navegador.NUDapostaInicio.Value = 3
+                    ranges.Add(navegador.NUDapostaInicio.Value & "-" & navegador.NUDapostaFim.Value)
+                    navegador.NUDapostaFim.Value = 1
+                    ranges.Add(navegador.NUDapostaInicio.Value & "-" & navegador.NUDapostaFim.Value)
                     Dim started As Boolean = False
                     AddHandler navegador.WvMegasena.NavigationCompleted,
                         Sub()
@@ -40,6 +48,7 @@ Public Class OnlineTests
                 Return True
             End Function
         user.Run(Sub() Gui.LoadAndOpen(Function(main) main.MenuP_Imprimir_Online))
+        Assert.Equal({"3-3", "1-1"}, ranges)
         Assert.Contains("3 apostas salvas. A última foi a número 3", user.Messages)
         Assert.Equal("""01 02 03 04 05 06 07 | teimosinha 2\n08 09 10 11 12 13 14 | teimosinha 2\n54 55 56 57 58 59 60 | teimosinha 2""", cart)
     End Sub
