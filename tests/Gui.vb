@@ -92,11 +92,11 @@ Public Class Gui
     End Sub
 
     ''' <summary>
-    ''' Starts the main window as the program does, and waits until its trial prompt has been
-    ''' answered, as a user does before anything else.
+    ''' Starts the main window as the program does (its default instance), and waits until its
+    ''' trial prompt has been answered, as a user does before anything else.
     ''' </summary>
     Public Shared Function StartMain() As Inicio
-        Dim main As New Inicio()
+        Dim main = Global.P.Megasena.My.MyProject.Forms.Inicio
         main.Show()
         WaitFor(Function() Not main.TimerAtivar.Enabled)
         Return main
@@ -178,6 +178,18 @@ Public Class Gui
             Thread.Sleep(20)
         Loop
     End Sub
+
+    ''' <summary>A click on a control that has no PerformClick, as the mouse gives it.</summary>
+    Public Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Whether Mono's window system lets the user reach the form (no modal window holds it).</summary>
+    Public Shared Function TakesInput(f As Form) As Boolean
+        Dim hwnd = GetType(Form).Assembly.GetType("System.Windows.Forms.Hwnd")
+        Dim window = hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {f.Handle})
+        Return CBool(hwnd.GetProperty("Enabled").GetValue(window))
+    End Function
 
     ''' <summary>Types into the only text box of Visual Basic's InputBox and presses OK.</summary>
     Public Shared Function TypeInInputBox(f As Form, value As String) As Boolean
