@@ -66,6 +66,7 @@ Public Class ImportarTxt
     End Sub
 
     Private Sub CbCabecalho_CheckedChanged(sender As Object, e As EventArgs) Handles CbCabecalho.CheckedChanged
+        If Not File.Exists(TextBoxPath.Text) Then Return
         Carica10records(TextBoxPath.Text)
         AssegnaListView()
     End Sub
@@ -174,7 +175,7 @@ Public Class ImportarTxt
                         Next
                     End If
 
-                    For J As Integer = 0 To X.Length - 1
+                    For J As Integer = 0 To Math.Min(X.Length, Len) - 1
                         Dim L As New Label
                         L = PanelPre.Controls("LP" & Format(J, ""))
                         L.Text &= X(J) & vbCrLf
@@ -369,6 +370,8 @@ ProssimaLinha:
 
             Catch ex As Exception
                 ListaColonne.Clear()
+                InCaricamento = False
+                AssegnaControlliFineCaricamento()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             Finally
                 If SrEg IsNot Nothing Then SrEg.Close()
