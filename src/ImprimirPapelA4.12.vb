@@ -187,8 +187,9 @@ Partial Public Class ImprimirPapelA4
                 Next
             End If
         End If
-        If CbImprimirNumeroVolanteA3.Checked Then e.Graphics.DrawString(IncVolanteA3, New Font("Arial", TestoA3, FontStyle.Regular, UnitaMisuraTestoA3(e)), Brushes.Black, PosXRiquadroVermelhoA3 + MK(2), LinhaCabecalhoA3 + PosYRiquadroVermelhoA3)
-        If CbImprimirNomeJogoA3.Checked Then e.Graphics.DrawString(NomeJogo, New Font("Arial", TestoA3, FontStyle.Regular, UnitaMisuraTestoA3(e)), Brushes.Black, PosXRiquadroVermelhoA3 + MK(2), LinhaNomeJogoA3 + PosYRiquadroVermelhoA3)
+        Dim FonteTestoA3 As New Font("Arial", TestoA3, FontStyle.Regular, UnitaMisuraTestoA3(e))
+        If CbImprimirNumeroVolanteA3.Checked Then e.Graphics.DrawString(IncVolanteA3, FonteTestoA3, Brushes.Black, PosXRiquadroVermelhoA3 + MK(2), LinhaCabecalhoA3 + PosYRiquadroVermelhoA3)
+        If CbImprimirNomeJogoA3.Checked Then e.Graphics.DrawString(NomeJogo, FonteTestoA3, Brushes.Black, PosXRiquadroVermelhoA3 + MK(2), LinhaNomeJogoA3 + PosYRiquadroVermelhoA3)
 
         ' The four-slip layout gives no room for the bet texts, so their option panels are
         ' disabled while it is selected.
@@ -201,24 +202,24 @@ Partial Public Class ImprimirPapelA4
                 ' Builds "n, m, " from the 1-based bet numbers. Trim and Mid then drop the
                 ' trailing ", ", e.g. IncApostaA3 = 3 with five bets gives "4, 5". The string is
                 ' never empty here, since a slip is drawn only when at least one bet exists.
-                For i As Byte = IncApostaA3 To IncApostaA3 + 2
+                For i As Integer = IncApostaA3 To IncApostaA3 + 2
                     If i <= ListaColonne.Count - 1 Then Stringa &= Format(i + 1, "") & ", "
                 Next
                 Stringa = Trim(Stringa)
                 Stringa = Mid(Stringa, 1, Stringa.Length - 1)
 
-                e.Graphics.DrawString(Stringa, New Font("Arial", TestoA3, FontStyle.Regular, UnitaMisuraTestoA3(e)), Brushes.Black, PosXRiquadroVermelhoA3 + MK(10), LinhaNumerosDasApostasA3 + PosYRiquadroVermelhoA3)
+                e.Graphics.DrawString(Stringa, FonteTestoA3, Brushes.Black, PosXRiquadroVermelhoA3 + MK(10), LinhaNumerosDasApostasA3 + PosYRiquadroVermelhoA3)
             End If
             If CbImprimirApostasEmNumerosA3.Checked Then
                 Dim Stringa As String = ""
                 Dim idx As Byte = 0, j As Byte = 0
-                For i As Byte = IncApostaA3 To IncApostaA3 + 2
+                For i As Integer = IncApostaA3 To IncApostaA3 + 2
                     If i <= ListaColonne.Count - 1 Then
                         Stringa = CreaStringaApostaA3(i)
                         ' Each listed bet goes on its own line, spaced MK(3) below the one before.
                         idx = MK(3 * j)
                         j += 1
-                        e.Graphics.DrawString(Stringa, New Font("Arial", TestoA3, FontStyle.Regular, UnitaMisuraTestoA3(e)), Brushes.Black, PosXRiquadroVermelhoA3 + MK(2), LinhaApostasEmNumerosA3 + PosYRiquadroVermelhoA3 + idx)
+                        e.Graphics.DrawString(Stringa, FonteTestoA3, Brushes.Black, PosXRiquadroVermelhoA3 + MK(2), LinhaApostasEmNumerosA3 + PosYRiquadroVermelhoA3 + idx)
                     End If
                 Next
             End If
@@ -227,6 +228,7 @@ Partial Public Class ImprimirPapelA4
             Panel6.Enabled = False
         End If
 
+        FonteTestoA3.Dispose()
     End Function
 #End Region
 End Class
