@@ -60,7 +60,7 @@ Partial Public Class ImprimirPapelA4
             Y = PosY + cotas2A3
         End If
         X += PosX
-        AssegnaRectBolaoA3 = New Rectangle(X, Y, MarcaPiccolaWA3, MarcaPiccolaHA3)
+        AssegnaRectBolaoA3 = New RectangleF(X, Y, MarcaPiccolaWA3, MarcaPiccolaHA3)
     End Function
     ''' <summary>
     ''' Compares the exact full type name, so only a PaintEventArgs itself gets 2. A derived type or
@@ -234,8 +234,8 @@ Partial Public Class ImprimirPapelA4
         If CbImprimirNumApostasA3.Checked = True Then ' imprime Numero dell'Aposta
             StrC = StrC & Format((El + 1), "") & "- "
         End If
-        ' JJ is a Byte, so a column with more than 256 numbers overflows the counter.
-        For JJ As Byte = 0 To ListaColonne(El).Colonna.Length - 1
+        ' JJ is an Integer, so the counter covers any column length.
+        For JJ As Integer = 0 To ListaColonne(El).Colonna.Length - 1
             StrC = StrC & Format(ListaColonne(El).Colonna(JJ), "0#")
             If JJ < (ListaColonne(El).Colonna.Length - 1) Then
                 StrC = StrC & ", "
