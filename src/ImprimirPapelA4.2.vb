@@ -46,6 +46,11 @@ Partial Public Class ImprimirPapelA4
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        If disposing Then
+            ColoreBordoRiquadro.Dispose()
+            ColoreBordoRiquadroVir.Dispose()
+            ColoreBordoRiquadroA3.Dispose()
+        End If
         ' Always called, whatever disposing is, so the base form releases its own resources.
         MyBase.Dispose(disposing)
     End Sub
