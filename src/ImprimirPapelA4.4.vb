@@ -409,7 +409,7 @@ Partial Public Class ImprimirPapelA4
         If PrintDialogA4.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             If ListaColonne.Count <> 0 Then
                 PrintDocumentSistemaA4.PrinterSettings = PrintDialogA4.PrinterSettings
-                If RBAtivarVolanteVir.Checked And RbVolantesFolhaA4Vir_1.Checked Then
+                If (RBAtivarVolanteVir.Checked And RbVolantesFolhaA4Vir_1.Checked) Or (RBAtivarVolanteA3.Checked And RbVolantesFolhaA4A3_1.Checked) Then
                     PrintDocumentSistemaA4.DefaultPageSettings.PaperSize = New PaperSize("Volantes", 334, 732)
                 Else
                     PrintDocumentSistemaA4.DefaultPageSettings.PaperSize = New PaperSize("Volantes", 826, 1169)
@@ -436,6 +436,7 @@ Partial Public Class ImprimirPapelA4
     ''' </summary>
     Private Sub PrintDocumentSistemaA4_BeginPrint(sender As Object, e As PrintEventArgs) Handles PrintDocumentSistemaA4.BeginPrint
         NumeroPaginaCom = 1
+        NumeroPaginaVir = 1
         NumeroPaginaA3 = 1
         IncVolanteVir = 0
         IncVolanteCom = 0
