@@ -217,20 +217,19 @@ Partial Public Class ImprimirPapelA4
         End If
 
         RettX = PrimaColonnaSxDezenasCom + PosX
+        Dim FontTesto As New System.Drawing.Font("Arial", TestoCom, FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit))
         If CbImprimirNumeroVolanteCom.Checked Then
-            e.Graphics.DrawString(IncVolanteCom, New System.Drawing.Font("Arial", TestoCom,
-                FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)), Brushes.Black,
+            e.Graphics.DrawString(IncVolanteCom, FontTesto, Brushes.Black,
                RettX, LinhaNumeroVolanteCom + PosY)
         End If
         If CbImprimirNomeJogoCom.Checked Then
-            e.Graphics.DrawString(NomeJogo, New System.Drawing.Font("Arial", TestoCom,
-                FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)), Brushes.Black,
+            e.Graphics.DrawString(NomeJogo, FontTesto, Brushes.Black,
                RettX, LinhaNomeJogoCom + PosY)
         End If
         If CbImprimirNumeroApostaCom.Checked And CbImprimirApostasEmNumerosCom.Checked = False Then
             Dim NumeriApostas As String = ""
             ' Bet numbers are printed one-based and only for indices still in the list.
-            For J As Byte = IncApostaCom To IncApostaCom + 1
+            For J As Integer = IncApostaCom To IncApostaCom + 1
                 If J <= ListaColonne.Count - 1 Then
                     NumeriApostas += Format(J + 1, "") + ", "
                 End If
@@ -240,24 +239,23 @@ Partial Public Class ImprimirPapelA4
             ' string is never empty here.
             NumeriApostas = Trim(NumeriApostas)
             NumeriApostas = Mid(NumeriApostas, 1, NumeriApostas.Length - 1)
-            e.Graphics.DrawString(NumeriApostas, New System.Drawing.Font("Arial", TestoCom,
-              FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)), Brushes.Black,
+            e.Graphics.DrawString(NumeriApostas, FontTesto, Brushes.Black,
              RettX, LinhaApostasEmNumerosCom + PosY)
         End If
         If CbImprimirApostasEmNumerosCom.Checked = True Then
             Dim Stringa As String = ""
             ' EspV is a Byte, so the spacing between the two bet lines is rounded to a whole unit.
             Dim EspV As Byte = 0
-            For J As Byte = IncApostaCom To IncApostaCom + 1
+            For J As Integer = IncApostaCom To IncApostaCom + 1
                 If J <= ListaColonne.Count - 1 Then
                     Stringa = CreaStringaApostaCom(J)
-                    e.Graphics.DrawString(Stringa, New System.Drawing.Font("Arial", TestoCom,
-                          FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)), Brushes.Black,
+                    e.Graphics.DrawString(Stringa, FontTesto, Brushes.Black,
                          RettX, LinhaApostasEmNumerosCom + EspV + PosY)
                     EspV += EspacoAposta1Aposta2Com
                 End If
             Next
         End If
+        FontTesto.Dispose()
     End Function
     ''' <summary>
     ''' Draws the sample slips either on the form or on a test page; e is late-bound so both
@@ -312,19 +310,21 @@ Partial Public Class ImprimirPapelA4
     ''' present.
     ''' </summary>
     Sub DisegnaApostasEmNumerosCom(ByVal e As Object, ByVal PosX As Integer, ByVal PosY As Integer, ByVal Col() As TipoCol, ByVal Ncol As Integer)
-        Dim SizeItem As System.Drawing.SizeF = e.Graphics.MeasureString(Ncol & " -", New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)))
+        Dim FonteApostas As New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit))
+        Dim SizeItem As System.Drawing.SizeF = e.Graphics.MeasureString(Ncol & " -", FonteApostas)
         Dim Larghezza As Single = SizeItem.Width
         Dim RifX As Single = RifBordoSxCom + 5
 
-        e.Graphics.DrawString(Ncol & " -", New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)),
+        e.Graphics.DrawString(Ncol & " -", FonteApostas,
                               Brushes.Black, RifX + PosX, LinhaApostasEmNumerosCom + PosY)
-        e.Graphics.DrawString(AssegnaApostas1_15Com(Col(0).Col), New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)),
+        e.Graphics.DrawString(AssegnaApostas1_15Com(Col(0).Col), FonteApostas,
                               Brushes.Black, RifX + Larghezza + PosX, LinhaApostasEmNumerosCom + PosY)
         If Not IsNothing(Col(1).Col) Then
-            e.Graphics.DrawString(Ncol + 1 & " -", New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)),
+            e.Graphics.DrawString(Ncol + 1 & " -", FonteApostas,
                                   Brushes.Black, RifX + PosX, LinhaApostasEmNumerosCom + EspacoAposta1Aposta2Com + PosY)
-            e.Graphics.DrawString(AssegnaApostas1_15Com(Col(1).Col), New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)),
+            e.Graphics.DrawString(AssegnaApostas1_15Com(Col(1).Col), FonteApostas,
                                   Brushes.Black, RifX + Larghezza + PosX, LinhaApostasEmNumerosCom + EspacoAposta1Aposta2Com + PosY)
         End If
+        FonteApostas.Dispose()
     End Sub
 End Class
