@@ -257,14 +257,15 @@ Partial Public Class ImprimirPapelA4
             End If
         End If
 
+        Dim FonteTestoVir As New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e))
         'Num volante
         If CbImprimirNumeroVolanteVir.Checked Then
-            e.Graphics.DrawString(IncVolanteVir, New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, PosXRiquadroVermelhoVir + MK(2), LinhaCabecalhoVir + PosYRiquadroVermelhoVir)
+            e.Graphics.DrawString(IncVolanteVir, FonteTestoVir, Brushes.Black, PosXRiquadroVermelhoVir + MK(2), LinhaCabecalhoVir + PosYRiquadroVermelhoVir)
         End If
 
         'NomeJogo
         If CbImprimirNomeJogoVir.Checked Then
-            e.Graphics.DrawString(NomeJogo, New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, PosXRiquadroVermelhoVir + MK(2), LinhaNomeJogoVir + PosYRiquadroVermelhoVir)
+            e.Graphics.DrawString(NomeJogo, FonteTestoVir, Brushes.Black, PosXRiquadroVermelhoVir + MK(2), LinhaNomeJogoVir + PosYRiquadroVermelhoVir)
         End If
 
 
@@ -276,7 +277,7 @@ Partial Public Class ImprimirPapelA4
 
                 Dim My As String = ""
 
-                For s As Byte = IncApostaVir To IncApostaVir + 2
+                For s As Integer = IncApostaVir To IncApostaVir + 2
                     If s <= ListaColonne.Count - 1 Then
                         ' Bet numbers are shown 1-based. Example: IncApostaVir = 3 with 5 bets
                         ' gives "4, 5, ", and Trim plus Mid turn it into "4, 5".
@@ -286,7 +287,7 @@ Partial Public Class ImprimirPapelA4
                 Next
                 My = Trim(My)
                 My = Mid(My, 1, My.Length - 1)
-                e.Graphics.DrawString(My, New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, PosXRiquadroVermelhoVir + MK(10), LinhaNumerosDasApostasVir + PosYRiquadroVermelhoVir)
+                e.Graphics.DrawString(My, FonteTestoVir, Brushes.Black, PosXRiquadroVermelhoVir + MK(10), LinhaNumerosDasApostasVir + PosYRiquadroVermelhoVir)
             End If
 
             If CbImprimirApostasEmNumerosVir.Checked Then
@@ -296,14 +297,14 @@ Partial Public Class ImprimirPapelA4
                 Yy = 0
                 QRy = 0
 
-                For s As Byte = IncApostaVir To IncApostaVir + 2
+                For s As Integer = IncApostaVir To IncApostaVir + 2
 
                     If s <= ListaColonne.Count - 1 Then
                         Str = CreaStringaApostaVir(s)
                         ' Each listed bet is printed three MK units below the previous one.
                         Yy = MK(3 * QRy)
                         QRy = QRy + 1
-                        e.Graphics.DrawString(Str, New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, PosXRiquadroVermelhoVir + MK(2), LinhaApostasEmNumerosVir + PosYRiquadroVermelhoVir + Yy)
+                        e.Graphics.DrawString(Str, FonteTestoVir, Brushes.Black, PosXRiquadroVermelhoVir + MK(2), LinhaApostasEmNumerosVir + PosYRiquadroVermelhoVir + Yy)
                     End If
 
                 Next
@@ -315,6 +316,7 @@ Partial Public Class ImprimirPapelA4
             PanelImprimirApostasEmNumeros.Enabled = False
         End If
 
+        FonteTestoVir.Dispose()
     End Function
 
     ''' <summary>
@@ -323,7 +325,8 @@ Partial Public Class ImprimirPapelA4
     ''' </summary>
     Public Sub DisegnaApostasEmNumerosVir(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal PosX As Integer, ByVal PosY As Integer, ByVal Col() As TipoCol, ByVal Ncol As Integer)
         Dim lunLabelVir As SizeF
-        lunLabelVir = e.Graphics.MeasureString(Ncol & " -", New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)))
+        Dim FonteApostasVir As New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e))
+        lunLabelVir = e.Graphics.MeasureString(Ncol & " -", FonteApostasVir)
         Dim spazioLabel As Single
         ' The numbers start after the measured width of the label, so they line up to the right of
         ' "N -" whatever the number of digits.
@@ -332,14 +335,15 @@ Partial Public Class ImprimirPapelA4
         ParziorPrintxOrdine = ColunaRifSxVir + 5
 
 
-        e.Graphics.DrawString(Ncol & " -", New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + PosX, Aposta1Vir + PosY)
-        e.Graphics.DrawString(AssegnaAposta1_10(Col(0).Col), New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta1Vir + PosY)
-        e.Graphics.DrawString(AssegnaAposta11_(Col(0).Col), New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta1Vir + SecondaRigaVir + PosY)
+        e.Graphics.DrawString(Ncol & " -", FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + PosX, Aposta1Vir + PosY)
+        e.Graphics.DrawString(AssegnaAposta1_10(Col(0).Col), FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta1Vir + PosY)
+        e.Graphics.DrawString(AssegnaAposta11_(Col(0).Col), FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta1Vir + SecondaRigaVir + PosY)
         If Not IsNothing(Col(1).Col) Then
-            e.Graphics.DrawString(Ncol + 1 & " -", New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + PosX, Aposta2Vir + PosY)
-            e.Graphics.DrawString(AssegnaAposta1_10(Col(1).Col), New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta2Vir + PosY)
-            e.Graphics.DrawString(AssegnaAposta11_(Col(1).Col), New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta2Vir + SecondaRigaVir + PosY)
+            e.Graphics.DrawString(Ncol + 1 & " -", FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + PosX, Aposta2Vir + PosY)
+            e.Graphics.DrawString(AssegnaAposta1_10(Col(1).Col), FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta2Vir + PosY)
+            e.Graphics.DrawString(AssegnaAposta11_(Col(1).Col), FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta2Vir + SecondaRigaVir + PosY)
         End If
+        FonteApostasVir.Dispose()
 
     End Sub
 
