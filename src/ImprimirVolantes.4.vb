@@ -100,7 +100,7 @@ Partial Public Class ImprimirVolantes
     End Sub
 
     Public Sub LeggeRegistro()
-        Dim myreg As RegistryKey
+        Dim myreg As RegistryKey = Nothing
         Dim SubKey As String
 
         '----------------------------------------------
@@ -151,7 +151,6 @@ Partial Public Class ImprimirVolantes
             NUDtraColonneNovo3V.Value = myreg.GetValue("NUD8Novo3V", 25.4)
             NUDlinhaNomeArquivoNovo3V.Value = myreg.GetValue("NUD9Novo3V", 50)
             NUDteimosinhaNovo3V.Value = myreg.GetValue("NUD10Novo3V", 580.0)
-            myreg.Close()
         Catch ex As Exception
             ' Any failure in the try block lands here and resets every position to its default,
             ' including values already read. A single stored value outside its control's range, or
@@ -194,6 +193,10 @@ Partial Public Class ImprimirVolantes
             NUDtraColonneNovo3V.Value = 25.4
             NUDlinhaNomeArquivoNovo3V.Value = 50
             NUDteimosinhaNovo3V.Value = 580
+        Finally
+            If myreg IsNot Nothing Then
+                myreg.Close()
+            End If
         End Try
 
     End Sub
