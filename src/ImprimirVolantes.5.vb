@@ -71,7 +71,9 @@ Partial Public Class ImprimirVolantes
             If CbImprimirNomeJogoOld.Checked Then Nf &= NomeJogo & " - "
             If CbImprimirNumVolanteOld.Checked Then Nf &= NumVol & " "
             If CbImprimirNumApostasOld.Checked Then Nf &= " (" & StringaVolante(Inc) & ")"
-            e.Graphics.DrawString(Nf, New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Pixel), Brushes.Black, NUDprimaColonnaOld.Value, NUDlinhaNomeArquivoOld.Value)
+            Using Fnt As New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Pixel)
+                e.Graphics.DrawString(Nf, Fnt, Brushes.Black, NUDprimaColonnaOld.Value, NUDlinhaNomeArquivoOld.Value)
+            End Using
         End If
 
         ' Printing stops when no bet remains after the three just printed, or when a page range
@@ -394,7 +396,9 @@ Partial Public Class ImprimirVolantes
             If CbImprimirNomeJogoBolao.Checked Then Nf &= NomeJogo & " - "
             If CbImprimirNumVolanteBolao.Checked Then Nf &= NumVol & " "
             If CbImprimirNumApostasBolao.Checked Then Nf &= " (" & StringaVolante(Inc) & ")"
-            e.Graphics.DrawString(Nf, New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Pixel), Brushes.Black, NUDprimaColonnaBolao.Value, NUDlinhaNomeArquivoBolao.Value)
+            Using Fnt As New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Pixel)
+                e.Graphics.DrawString(Nf, Fnt, Brushes.Black, NUDprimaColonnaBolao.Value, NUDlinhaNomeArquivoBolao.Value)
+            End Using
         End If
 
         ' Printing stops when no bet remains after this pair, or when this slip number is the last
