@@ -82,7 +82,9 @@ fine:   'Imprimo i pallini del numjogo e delle bollinature in configurazione ini
             If CbImprimirNomeJogoVirada.Checked Then S &= NomeJogo & " - "
             If CbImprimirNumVolanteVirada.Checked Then S &= NumVol & " "
             If CbImprimirNumApostasVirada.Checked Then S &= " (" & StringaVolante(Inc) & ")"
-            e.Graphics.DrawString(S, New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Pixel), Brushes.Black, NUDprimaColonnaVirada.Value, NUDlinhaNomeArquivoVirada.Value)
+            Using F As New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Pixel)
+                e.Graphics.DrawString(S, F, Brushes.Black, NUDprimaColonnaVirada.Value, NUDlinhaNomeArquivoVirada.Value)
+            End Using
         End If
         ' The job stops when no entry exists at Inc + 3 for the next slip. For example, with 7
         ' entries and Inc = 3, index 6 is still left, so another page follows. With 6 entries it
@@ -368,13 +370,15 @@ fine:   'Imprimo i pallini del numjogo e delle bollinature in configurazione ini
             StampaSegno(e, B)
         End If
         If CBativarCotasNovo3V.Checked Then StampaCotasBolaoNovo3V(NUDcotasNovo3V.Value, e)
-        If CbImprimirNomeJogoNovo3V.Checked Then e.Graphics.DrawString(NomeJogo, New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Pixel), Brushes.Black, NUDprimaColonnaNovo3V.Value, NUDlinhaNomeArquivoNovo3V.Value)
-        If CbImprimirNumVolanteNovo3V.Checked Or CbImprimirNumApostasNovo3V.Checked Then
-            Dim S As String = ""
-            If CbImprimirNumVolanteNovo3V.Checked Then S &= NumVol & " "
-            If CbImprimirNumApostasNovo3V.Checked Then S &= " (" & StringaVolante(Inc) & ")"
-            e.Graphics.DrawString(S, New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Pixel), Brushes.Black, NUDprimaColonnaNovo3V.Value, NUDlinhaNomeArquivoNovo3V.Value + 30)
-        End If
+        Using F As New Font("Arial", 16, FontStyle.Regular, GraphicsUnit.Pixel)
+            If CbImprimirNomeJogoNovo3V.Checked Then e.Graphics.DrawString(NomeJogo, F, Brushes.Black, NUDprimaColonnaNovo3V.Value, NUDlinhaNomeArquivoNovo3V.Value)
+            If CbImprimirNumVolanteNovo3V.Checked Or CbImprimirNumApostasNovo3V.Checked Then
+                Dim S As String = ""
+                If CbImprimirNumVolanteNovo3V.Checked Then S &= NumVol & " "
+                If CbImprimirNumApostasNovo3V.Checked Then S &= " (" & StringaVolante(Inc) & ")"
+                e.Graphics.DrawString(S, F, Brushes.Black, NUDprimaColonnaNovo3V.Value, NUDlinhaNomeArquivoNovo3V.Value + 30)
+            End If
+        End Using
         ' The job stops when no entry exists at Inc + 3, or when the slip numbered NumVol is the
         ' last page of a page range.
         If Inc + 3 > ListaColonne.Count - 1 Or
