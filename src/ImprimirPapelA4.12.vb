@@ -49,7 +49,7 @@ Partial Public Class ImprimirPapelA4
                 Else
                     Dim Stringa As String = Trim(Format(Cote(idx), ""))
                     For i As Byte = 0 To Stringa.Length - 1
-                        rc = AssegnaRectCotasNA3(Stringa(i), i, PosX, PosY)
+                        rc = AssegnaRectCotasNA3(Stringa(i), If(Stringa.Length = 1, CByte(1), i), PosX, PosY)
                         e.Graphics.FillRectangle(Brushes.Black, rc)
                     Next
                 End If
@@ -182,7 +182,7 @@ Partial Public Class ImprimirPapelA4
             Else
                 Dim Stringa As String = Trim(Format(NUDcotasBolaoA3.Value, ""))
                 For i As Byte = 0 To Stringa.Length - 1
-                    Dim rc As RectangleF = AssegnaRectCotasNA3(Stringa(i), i, PosX, PosY)
+                    Dim rc As RectangleF = AssegnaRectCotasNA3(Stringa(i), If(Stringa.Length = 1, CByte(1), i), PosX, PosY)
                     e.Graphics.FillRectangle(Brushes.Black, rc)
                 Next
             End If

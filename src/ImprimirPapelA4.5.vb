@@ -128,7 +128,7 @@ Partial Public Class ImprimirPapelA4
                 Else
                     Dim Stringa As String = Trim(Format(ColT(J), ""))
                     For K As Byte = 0 To Stringa.Length - 1
-                        Dim Rett As RectangleF = AssegnaRectCotasNCom(Stringa(K), K, PosX, PosY)
+                        Dim Rett As RectangleF = AssegnaRectCotasNCom(Stringa(K), If(Stringa.Length = 1, CByte(1), K), PosX, PosY)
                         e.Graphics.FillRectangle(Brushes.Black, Rett)
 
                     Next
@@ -210,7 +210,7 @@ Partial Public Class ImprimirPapelA4
             Else
                 Dim Stringa As String = Trim(Format(NUDcotasCom.Value, ""))
                 For J As Byte = 0 To Stringa.Length - 1
-                    RettC = AssegnaRectCotasNCom(Stringa(J), J, PosX, PosY)
+                    RettC = AssegnaRectCotasNCom(Stringa(J), If(Stringa.Length = 1, CByte(1), J), PosX, PosY)
                     e.Graphics.FillRectangle(Brushes.Black, RettC)
                 Next
             End If

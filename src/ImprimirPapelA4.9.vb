@@ -56,7 +56,7 @@ Partial Public Class ImprimirPapelA4
                 Else
                     Dim Nz As String = Trim(Format(Mycota(j), ""))
                     For p = 0 To Nz.Length - 1
-                        z = AssegnaRectCotasNVir(Nz(p), p, PosX, PosY)
+                        z = AssegnaRectCotasNVir(Nz(p), If(Nz.Length = 1, 1, p), PosX, PosY)
                         e.Graphics.FillRectangle(Brushes.Black, z)
                     Next
                 End If
@@ -251,7 +251,7 @@ Partial Public Class ImprimirPapelA4
             Else
                 Dim Nz As String = Trim(Format(NUDcotasBolaoVir.Value, ""))
                 For j = 0 To Nz.Length - 1
-                    z = AssegnaRectCotasNVir(Nz(j), j, PosX, PosY)
+                    z = AssegnaRectCotasNVir(Nz(j), If(Nz.Length = 1, 1, j), PosX, PosY)
                     e.Graphics.FillRectangle(Brushes.Black, z)
                 Next
             End If

@@ -24,8 +24,8 @@ Partial Public Class ImprimirVolantes
         Return R
     End Function
     ''' <summary>
-    ''' Each decimal digit of Num is marked with its index as the position. Only one or two digits
-    ''' map to a position, so 100 is sent to its own mark instead.
+    ''' Each decimal digit of Num is marked with its index as the position, a single digit with the
+    ''' units position 1. Only one or two digits map to a position, so 100 has its own mark instead.
     ''' </summary>
     Sub StampaCotasBolao(Num As Byte, e As PrintPageEventArgs)
         If Num = 100 Then
@@ -36,7 +36,7 @@ Partial Public Class ImprimirVolantes
             M = Trim(Format(Num))
             n2 = M.Length
             For i As Byte = 0 To n2 - 1
-                StampaSegno(e, AssegnaRectCotasBolaoN(M(i), i))
+                StampaSegno(e, AssegnaRectCotasBolaoN(M(i), If(n2 = 1, CByte(1), i)))
             Next
         End If
     End Sub
@@ -319,8 +319,8 @@ fine:   'Imprimo i pallini del numjogo e delle bollinature in configurazione ini
         Return R
     End Function
     ''' <summary>
-    ''' Each decimal digit of Num is marked with its index as the position. Only one or two digits
-    ''' map to a position, so 100 is sent to its own mark instead.
+    ''' Each decimal digit of Num is marked with its index as the position, a single digit with the
+    ''' units position 1. Only one or two digits map to a position, so 100 has its own mark instead.
     ''' </summary>
     Sub StampaCotasBolaoVirada(Num As Byte, e As PrintPageEventArgs)
         If Num = 100 Then
@@ -331,7 +331,7 @@ fine:   'Imprimo i pallini del numjogo e delle bollinature in configurazione ini
             M = Trim(Format(Num))
             n2 = M.Length
             For i As Byte = 0 To n2 - 1
-                StampaSegno(e, AssegnaRectCotasBolaoNVirada(M(i), i))
+                StampaSegno(e, AssegnaRectCotasBolaoNVirada(M(i), If(n2 = 1, CByte(1), i)))
             Next
         End If
     End Sub

@@ -99,10 +99,10 @@ Partial Public Class ImprimirVolantes
 
         Else
             local = Trim(Format(Num, ""))
-            ' N is both the character index and the L flag, so a one-digit count uses only the
-            ' first-row placement.
+            ' N is both the character index and the L flag; a one-digit count uses the
+            ' second-row placement.
             For N As Byte = 0 To local.Length - 1
-                StampaSegno(e, AssegnaRectCotasBolaoNNovo3V(local(N), N))
+                StampaSegno(e, AssegnaRectCotasBolaoNNovo3V(local(N), If(local.Length = 1, CByte(1), N)))
             Next
 
         End If
