@@ -385,7 +385,7 @@ Fine:
                 AssegnaImageDezenas()
             End If
         Else
-            ListaColonne.Clear()
+            If ApostasCarregadas = 0 Then ListaColonne.Clear()
         End If
         ImportarTxt.Dispose()
     End Sub
