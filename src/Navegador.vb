@@ -127,7 +127,7 @@ Public Class Navegador
         ' example, with start 5 and end 4, end becomes 6.
         If NUDapostaInicio.Value > NUDapostaFim.Value Then
             If NUDapostaFim.Value < NUDapostaFim.Maximum Then
-                NUDapostaFim.Value = NUDapostaInicio.Value + 1
+                NUDapostaFim.Value = Math.Min(NUDapostaInicio.Value + 1, NUDapostaFim.Maximum)
             Else
                 NUDapostaInicio.Value = NUDapostaFim.Maximum
             End If
@@ -252,7 +252,7 @@ Public Class Navegador
         Tex = Tex & "Para continuar fechar este box e retornar à pagina do jogo e entrar novamente." & vbCrLf
         Tex = Tex & " Para esvaziar o carrinho, é possível fazer o pagamento das apostas carregadas, no site da CEF. Em seguida reabrir o aplicativo para continuar. " & vbCrLf
         Tex = Tex & vbCrLf
-        Tex = Tex & "Foram salvas " & CStr(Apt) & " apostas. A última foi a Nº" & Format((IncAposta + 1), "")
+        Tex = Tex & "Foram salvas " & CStr(Apt) & " apostas. A última foi a Nº" & Format(IncAposta, "")
 
         ' This undoes the DisablePowerSaving call made when the run started.
         PowerManagement.EnablePowerSaving()
@@ -377,6 +377,7 @@ Public Class Navegador
                 For i As Byte = 0 To ListaColonne.Item(IncAposta).Colonna.Length - 1
                     Dim IDNumero As String = Obj.IdNumero & Format(ListaColonne.Item(IncAposta).Colonna(i), "0#")
                     If WebBrowser1.Document.GetElementById(IDNumero).GetAttribute(Obj.ClassName) <> Str Then
+                        Timer1.Start()
                         Exit Sub
                     End If
                 Next

@@ -179,15 +179,15 @@ Public Class NavegadorWv
     End Sub
 
     ''' <summary>
-    ''' Reports how many bets reached the cart and the one-based number of the bet being processed
-    ''' when the run stopped.
+    ''' Reports how many bets reached the cart and the one-based number of the last bet saved, the
+    ''' one before the bet being processed when the run stopped.
     ''' </summary>
     Public Sub Erro()
         Dim S As String = ""
         S += "O processo parou devido a um evento inesperado. Por exemplo, o site da CEF pode ter pulado de página!" + vbNewLine
         S += "Para continuar fechar este box e retornar à pagina do jogo e entrar novamente." + vbNewLine
         S += " Para esvaziar o carrinho, é possível fazer o pagamento das apostas carregadas, no site da CEF. Em seguida reabrir o aplicativo para continuar. " + vbNewLine + vbNewLine
-        S += "Foram salvas " & Apt & " apostas. A última foi a Nº" & Format(IncAposta + 1, "")
+        S += "Foram salvas " & Apt & " apostas. A última foi a Nº" & Format(IncAposta, "")
         PowerManagement.EnablePowerSaving()
         MsgBox(S, MsgBoxStyle.Critical)
     End Sub
