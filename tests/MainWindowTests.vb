@@ -44,6 +44,52 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub CarregarJogo_CancelledKeepsTheGameLoadedBefore()
+        Dim import = Gui.Import(Gui.GameFile("1;2;3;4;5;6", "7;8;9;10;11;12"), "RbPontoVirgula")
+        Dim opened As Integer = 0
+        Dim user As New Gui With {.Answer = Function(f)
+                                                If TypeOf f IsNot ImportarTxt Then Return False
+                                                opened += 1
+                                                Return opened = 1 AndAlso import(f)
+                                            End Function}
+        user.Run(
+            Sub()
+                Dim main = Gui.StartMain()
+                main.MenuP_Abrir.PerformClick()
+                main.MenuP_Abrir.PerformClick()
+                Assert.Equal(2, opened)
+                Assert.Equal("2", main.LabelCarregadas.Text)
+                Assert.Equal(2, ListaColonne.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ImportarTxt_StaysUsableAfterTheHeaderBoxWithoutAFileALongerLineAndABadNumber()
+        Dim path = Gui.GameFile("1;2;3;4;5;6", "1;2;3;4;5;6;7", "-5;2;3;4;5;6")
+        Dim usable As Boolean = False
+        Dim user As New Gui()
+        user.Answer = Function(f)
+                          Dim dialog = TryCast(f, ImportarTxt)
+                          If dialog Is Nothing Then Return False
+                          dialog.CbCabecalho.Checked = True
+                          dialog.CbCabecalho.Checked = False
+                          dialog.TextBoxPath.Text = path
+                          dialog.Carica10records(path)
+                          dialog.RbPontoVirgula.Checked = True
+                          dialog.AssegnaListView()
+                          dialog.CbEliminarLinhas.Checked = True
+                          dialog.ButtonOk.PerformClick()
+                          usable = dialog.Visible AndAlso dialog.ButtonOk.Enabled AndAlso dialog.PanelControlli.Enabled
+                          dialog.ButtonCancelar.PerformClick()
+                          Return True
+                      End Function
+        user.Run(Sub() Gui.StartMain().MenuP_Abrir.PerformClick())
+        ' the only message is the error of the bad number
+        Assert.Equal({New OverflowException().Message}, user.Messages)
+        Assert.True(usable)
+    End Sub
+
+    <Fact>
     Public Sub Mudar_RecomputesTheCostAndTheNextStartReadsItBack()
         Dim user As New Gui With {.Answer = Function(f) Gui.TypeInInputBox(f, "5")}
         user.Run(

@@ -30,8 +30,8 @@ Public Class PapelA4Tests
 
     ''' <summary>
     ''' Slip p (from 1) of the sheet lies at 20 + its column's widths, 2 + its row's heights
-    ''' (millimetres); each carries the cut lines of its frame, both its bets in the two grids, and
-    ''' the count of numbers.
+    ''' (millimetres); each carries the cut lines of its frame, both its bets in the two grids, the
+    ''' count of numbers and the shares.
     ''' </summary>
     Private Shared Function Faults(a4 As ImprimirPapelA4, pages As PreviewPageInfo()) As List(Of String)
         Dim found As New List(Of String)
@@ -52,6 +52,10 @@ Public Class PapelA4Tests
             Next
             Dim count As RectangleF = a4.AssegnaRectNumJogoCom(6, x, y)
             If At(page, count.X + count.Width / 2, count.Y + count.Height / 2).GetBrightness() > 0.5 Then found.Add("slip " & p & ": count")
+            ' a count of one digit, 5 shares, is marked on the units row, not on the tens row
+            Dim units As RectangleF = a4.AssegnaRectCotasNCom("5", 1, x, y), tens As RectangleF = a4.AssegnaRectCotasNCom("5", 0, x, y)
+            If At(page, units.X + units.Width / 2, units.Y + units.Height / 2).GetBrightness() > 0.5 OrElse
+                At(page, tens.X + tens.Width / 2, tens.Y + tens.Height / 2).GetBrightness() < 0.5 Then found.Add("slip " & p & ": 5 shares")
         Next
         Return found
     End Function
@@ -68,6 +72,8 @@ Public Class PapelA4Tests
                 Dim a4 = TryCast(f, ImprimirPapelA4)
                 If a4 Is Nothing Then Return False
                 a4.RbVolantesFolhaCom_4.Checked = True
+                a4.CbImprimirCotasCom.Checked = True
+                a4.NUDcotasCom.Value = 5
                 a4.MenuP_Imprimir_Visualizar.Checked = False
                 Dim preview As New PreviewPrintController()
                 a4.PrintDocumentSistemaA4.PrintController = preview

@@ -8,14 +8,16 @@ Public Class VolantesTests
     ''' <summary>The tabs in order, and the bets that one slip of each carries.</summary>
     Private Shared ReadOnly Tipos As String() = {"Old", "Bolao", "Virada", "Novo3V"}
     Private Shared ReadOnly Rows As String() = {"NUDprimaRiga", "NUDsecondoGruppo", "NUDterzoGruppo"}
+    ''' <summary>The tabs that mark a share count, and the end of their routine's name.</summary>
+    Private Shared ReadOnly Cotas As New Dictionary(Of String, String) From {{"Bolao", ""}, {"Virada", "Virada"}, {"Novo3V", "Novo3V"}}
 
     Private Shared Function Marked(page As Bitmap, mark As Rectangle) As Boolean
         Return page.GetPixel(mark.X + mark.Width \ 2, mark.Y + mark.Height \ 2).GetBrightness() < 0.5
     End Function
 
     ''' <summary>
-    ''' Every number of the slip's bets, in the rows of its groups, and the count of numbers of
-    ''' the bets (7 here, not 6) carry a mark.
+    ''' Every number of the slip's bets, in the rows of its groups, the count of numbers of the
+    ''' bets (7 here, not 6) and, where the slip has them, the shares carry a mark.
     ''' </summary>
     Private Shared Function Faults(volantes As ImprimirVolantes, tipo As String, pages As PreviewPageInfo()) As List(Of String)
         Dim found As New List(Of String)
@@ -34,12 +36,15 @@ Public Class VolantesTests
             Next
             If Not Marked(page, CallByName(volantes, "AssegnaRectNumJogo" & tipo, CallType.Method, CByte(7))) Then found.Add(tipo & ": count 7")
             If Marked(page, CallByName(volantes, "AssegnaRectNumJogo" & tipo, CallType.Method, CByte(6))) Then found.Add(tipo & ": count 6")
+            ' a count of one digit, 5 shares, is marked on the units row, not on the tens row
+            If Cotas.ContainsKey(tipo) AndAlso (Not Marked(page, CallByName(volantes, "AssegnaRectCotasBolaoN" & Cotas(tipo), CallType.Method, "5", CByte(1))) OrElse
+                Marked(page, CallByName(volantes, "AssegnaRectCotasBolaoN" & Cotas(tipo), CallType.Method, "5", CByte(0)))) Then found.Add(tipo & ": 5 shares")
         Next
         Return found
     End Function
 
     <Fact>
-    Public Sub ImprimirFechamento_MarksTheNumbersAndTheirCountOnEverySlipType()
+    Public Sub ImprimirFechamento_MarksTheNumbersTheirCountAndTheSharesOnEverySlipType()
         Dim path = Gui.GameFile("1 2 3 4 5 6 7", "8 9 10 11 12 13 14", "54 55 56 57 58 59 60")
         Dim import = Gui.Import(path, "RbEspaco")
         Dim found As New List(Of String)
@@ -49,6 +54,9 @@ Public Class VolantesTests
                 If import(f) OrElse Gui.PressPrint(f) Then Return True
                 Dim volantes = TryCast(f, ImprimirVolantes)
                 If volantes Is Nothing Then Return False
+                volantes.CBativarCotas.Checked = True : volantes.NUDcotas.Value = 5
+                volantes.CBativarCotasVirada.Checked = True : volantes.NUDcotasVirada.Value = 5
+                volantes.CBativarCotasNovo3V.Checked = True : volantes.NUDcotasNovo3V.Value = 5
                 For tab As Integer = 0 To Tipos.Length - 1
                     volantes.TabControlVolantes.SelectedIndex = tab
                     Dim preview As New PreviewPrintController()
