@@ -65,6 +65,8 @@ Public Class Gui
             Throw New TimeoutException("the steps did not end; messages: " & String.Join(" | ", Messages))
         End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message & " (messages: " & String.Join(" | ", Messages) & ")", failure)
+        Dim failed = Messages.FirstOrDefault(Function(m) m.StartsWith("the answer failed"))
+        If failed IsNot Nothing Then Throw New Exception(failed)
     End Sub
 
     ''' <summary>

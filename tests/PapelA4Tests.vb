@@ -11,14 +11,21 @@ Public Class PapelA4Tests
         Return CSng(GetType(ImprimirPapelA4).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(a4))
     End Function
 
+    ''' <summary>Pixels a millimetre, at the resolution that drawing on the page uses.</summary>
+    Private Shared Function Scale(page As Bitmap) As Single
+        Using g = Graphics.FromImage(page)
+            Return g.DpiX / 25.4F
+        End Using
+    End Function
+
     ''' <summary>The colour at a point given in millimetres, as the sheet is drawn.</summary>
     Private Shared Function At(page As Bitmap, x As Single, y As Single) As Color
-        Dim scale As Single = page.HorizontalResolution / 25.4F
+        Dim scale As Single = PapelA4Tests.Scale(page)
         Return page.GetPixel(CInt(x * scale), CInt(y * scale))
     End Function
 
     Private Shared Function Red(page As Bitmap, x As Single, y As Single) As Boolean
-        Dim scale As Single = page.HorizontalResolution / 25.4F
+        Dim scale As Single = PapelA4Tests.Scale(page)
         For dx As Integer = -1 To 1
             For dy As Integer = -1 To 1
                 Dim c = page.GetPixel(CInt(x * scale) + dx, CInt(y * scale) + dy)
@@ -71,6 +78,7 @@ Public Class PapelA4Tests
                 If import(f) OrElse Gui.PressPrint(f) Then Return True
                 Dim a4 = TryCast(f, ImprimirPapelA4)
                 If a4 Is Nothing Then Return False
+                a4.TabControl1.SelectedIndex = 0 ' the Com tab; the window opens on A3
                 a4.RbVolantesFolhaCom_4.Checked = True
                 a4.CbImprimirCotasCom.Checked = True
                 a4.NUDcotasCom.Value = 5
