@@ -347,7 +347,7 @@ Partial Public Class ImprimirPapelA4
     ''' Draws one page of combinations for the active layout. The Disegna routines advance the page
     ''' and entry counters set up in MenuP_Imprimir_Proprieta_Click.
     ''' </summary>
-    Private Sub PrintDocumentSistemaCom_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocumentSistemaA4.PrintPage
+    Private Sub PrintDocumentSistemaA4_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocumentSistemaA4.PrintPage
         e.Graphics.PageUnit = GraphicsUnit.Millimeter
 
         If Me.RBAtivarVolanteCom.Checked Then
