@@ -217,13 +217,13 @@ Partial Public Class ImprimirPapelA4
         End If
 
         RettX = PrimaColonnaSxDezenasCom + PosX
-        Dim FontTesto As New System.Drawing.Font("Arial", TestoCom, FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit))
+        Dim FonteTestoCom As New System.Drawing.Font("Arial", TestoCom, FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit))
         If CbImprimirNumeroVolanteCom.Checked Then
-            e.Graphics.DrawString(IncVolanteCom, FontTesto, Brushes.Black,
+            e.Graphics.DrawString(IncVolanteCom, FonteTestoCom, Brushes.Black,
                RettX, LinhaNumeroVolanteCom + PosY)
         End If
         If CbImprimirNomeJogoCom.Checked Then
-            e.Graphics.DrawString(NomeJogo, FontTesto, Brushes.Black,
+            e.Graphics.DrawString(NomeJogo, FonteTestoCom, Brushes.Black,
                RettX, LinhaNomeJogoCom + PosY)
         End If
         If CbImprimirNumeroApostaCom.Checked And CbImprimirApostasEmNumerosCom.Checked = False Then
@@ -239,7 +239,7 @@ Partial Public Class ImprimirPapelA4
             ' string is never empty here.
             NumeriApostas = Trim(NumeriApostas)
             NumeriApostas = Mid(NumeriApostas, 1, NumeriApostas.Length - 1)
-            e.Graphics.DrawString(NumeriApostas, FontTesto, Brushes.Black,
+            e.Graphics.DrawString(NumeriApostas, FonteTestoCom, Brushes.Black,
              RettX, LinhaApostasEmNumerosCom + PosY)
         End If
         If CbImprimirApostasEmNumerosCom.Checked = True Then
@@ -249,13 +249,13 @@ Partial Public Class ImprimirPapelA4
             For J As Integer = IncApostaCom To IncApostaCom + 1
                 If J <= ListaColonne.Count - 1 Then
                     Stringa = CreaStringaApostaCom(J)
-                    e.Graphics.DrawString(Stringa, FontTesto, Brushes.Black,
+                    e.Graphics.DrawString(Stringa, FonteTestoCom, Brushes.Black,
                          RettX, LinhaApostasEmNumerosCom + EspV + PosY)
                     EspV += EspacoAposta1Aposta2Com
                 End If
             Next
         End If
-        FontTesto.Dispose()
+        FonteTestoCom.Dispose()
     End Function
     ''' <summary>
     ''' Draws the sample slips either on the form or on a test page; e is late-bound so both
@@ -310,21 +310,21 @@ Partial Public Class ImprimirPapelA4
     ''' present.
     ''' </summary>
     Sub DisegnaApostasEmNumerosCom(ByVal e As Object, ByVal PosX As Integer, ByVal PosY As Integer, ByVal Col() As TipoCol, ByVal Ncol As Integer)
-        Dim FonteApostas As New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit))
-        Dim SizeItem As System.Drawing.SizeF = e.Graphics.MeasureString(Ncol & " -", FonteApostas)
+        Dim FonteApostasCom As New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit))
+        Dim SizeItem As System.Drawing.SizeF = e.Graphics.MeasureString(Ncol & " -", FonteApostasCom)
         Dim Larghezza As Single = SizeItem.Width
         Dim RifX As Single = RifBordoSxCom + 5
 
-        e.Graphics.DrawString(Ncol & " -", FonteApostas,
+        e.Graphics.DrawString(Ncol & " -", FonteApostasCom,
                               Brushes.Black, RifX + PosX, LinhaApostasEmNumerosCom + PosY)
-        e.Graphics.DrawString(AssegnaApostas1_15Com(Col(0).Col), FonteApostas,
+        e.Graphics.DrawString(AssegnaApostas1_15Com(Col(0).Col), FonteApostasCom,
                               Brushes.Black, RifX + Larghezza + PosX, LinhaApostasEmNumerosCom + PosY)
         If Not IsNothing(Col(1).Col) Then
-            e.Graphics.DrawString(Ncol + 1 & " -", FonteApostas,
+            e.Graphics.DrawString(Ncol + 1 & " -", FonteApostasCom,
                                   Brushes.Black, RifX + PosX, LinhaApostasEmNumerosCom + EspacoAposta1Aposta2Com + PosY)
-            e.Graphics.DrawString(AssegnaApostas1_15Com(Col(1).Col), FonteApostas,
+            e.Graphics.DrawString(AssegnaApostas1_15Com(Col(1).Col), FonteApostasCom,
                                   Brushes.Black, RifX + Larghezza + PosX, LinhaApostasEmNumerosCom + EspacoAposta1Aposta2Com + PosY)
         End If
-        FonteApostas.Dispose()
+        FonteApostasCom.Dispose()
     End Sub
 End Class
