@@ -310,21 +310,19 @@ Partial Public Class ImprimirPapelA4
     ''' present.
     ''' </summary>
     Sub DisegnaApostasEmNumerosCom(ByVal e As Object, ByVal PosX As Integer, ByVal PosY As Integer, ByVal Col() As TipoCol, ByVal Ncol As Integer)
-        Dim FonteApostasCom As New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit))
-        Dim SizeItem As System.Drawing.SizeF = e.Graphics.MeasureString(Ncol & " -", FonteApostasCom)
+        Dim SizeItem As System.Drawing.SizeF = e.Graphics.MeasureString(Ncol & " -", New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)))
         Dim Larghezza As Single = SizeItem.Width
         Dim RifX As Single = RifBordoSxCom + 5
 
-        e.Graphics.DrawString(Ncol & " -", FonteApostasCom,
+        e.Graphics.DrawString(Ncol & " -", New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)),
                               Brushes.Black, RifX + PosX, LinhaApostasEmNumerosCom + PosY)
-        e.Graphics.DrawString(AssegnaApostas1_15Com(Col(0).Col), FonteApostasCom,
+        e.Graphics.DrawString(AssegnaApostas1_15Com(Col(0).Col), New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)),
                               Brushes.Black, RifX + Larghezza + PosX, LinhaApostasEmNumerosCom + PosY)
         If Not IsNothing(Col(1).Col) Then
-            e.Graphics.DrawString(Ncol + 1 & " -", FonteApostasCom,
+            e.Graphics.DrawString(Ncol + 1 & " -", New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)),
                                   Brushes.Black, RifX + PosX, LinhaApostasEmNumerosCom + EspacoAposta1Aposta2Com + PosY)
-            e.Graphics.DrawString(AssegnaApostas1_15Com(Col(1).Col), FonteApostasCom,
+            e.Graphics.DrawString(AssegnaApostas1_15Com(Col(1).Col), New Font("Arial", TestoCom, System.Drawing.FontStyle.Regular, CType(UnitaMisuraTestoCom(e), GraphicsUnit)),
                                   Brushes.Black, RifX + Larghezza + PosX, LinhaApostasEmNumerosCom + EspacoAposta1Aposta2Com + PosY)
         End If
-        FonteApostasCom.Dispose()
     End Sub
 End Class

@@ -325,8 +325,7 @@ Partial Public Class ImprimirPapelA4
     ''' </summary>
     Public Sub DisegnaApostasEmNumerosVir(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal PosX As Integer, ByVal PosY As Integer, ByVal Col() As TipoCol, ByVal Ncol As Integer)
         Dim lunLabelVir As SizeF
-        Dim FonteApostasVir As New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e))
-        lunLabelVir = e.Graphics.MeasureString(Ncol & " -", FonteApostasVir)
+        lunLabelVir = e.Graphics.MeasureString(Ncol & " -", New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)))
         Dim spazioLabel As Single
         ' The numbers start after the measured width of the label, so they line up to the right of
         ' "N -" whatever the number of digits.
@@ -335,15 +334,14 @@ Partial Public Class ImprimirPapelA4
         ParziorPrintxOrdine = ColunaRifSxVir + 5
 
 
-        e.Graphics.DrawString(Ncol & " -", FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + PosX, Aposta1Vir + PosY)
-        e.Graphics.DrawString(AssegnaAposta1_10(Col(0).Col), FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta1Vir + PosY)
-        e.Graphics.DrawString(AssegnaAposta11_(Col(0).Col), FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta1Vir + SecondaRigaVir + PosY)
+        e.Graphics.DrawString(Ncol & " -", New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + PosX, Aposta1Vir + PosY)
+        e.Graphics.DrawString(AssegnaAposta1_10(Col(0).Col), New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta1Vir + PosY)
+        e.Graphics.DrawString(AssegnaAposta11_(Col(0).Col), New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta1Vir + SecondaRigaVir + PosY)
         If Not IsNothing(Col(1).Col) Then
-            e.Graphics.DrawString(Ncol + 1 & " -", FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + PosX, Aposta2Vir + PosY)
-            e.Graphics.DrawString(AssegnaAposta1_10(Col(1).Col), FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta2Vir + PosY)
-            e.Graphics.DrawString(AssegnaAposta11_(Col(1).Col), FonteApostasVir, Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta2Vir + SecondaRigaVir + PosY)
+            e.Graphics.DrawString(Ncol + 1 & " -", New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + PosX, Aposta2Vir + PosY)
+            e.Graphics.DrawString(AssegnaAposta1_10(Col(1).Col), New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta2Vir + PosY)
+            e.Graphics.DrawString(AssegnaAposta11_(Col(1).Col), New Font("Arial", TestoVir, FontStyle.Regular, UnitaMisuraTestoVir(e)), Brushes.Black, ParziorPrintxOrdine + spazioLabel + PosX, Aposta2Vir + SecondaRigaVir + PosY)
         End If
-        FonteApostasVir.Dispose()
 
     End Sub
 
