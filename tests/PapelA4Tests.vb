@@ -18,10 +18,10 @@ Public Class PapelA4Tests
         End Using
     End Function
 
-    ''' <summary>The colour at a point given in millimetres, as the sheet is drawn.</summary>
-    Private Shared Function At(page As Bitmap, x As Single, y As Single) As Color
+    ''' <summary>Whether the middle of a mark given in millimetres, as the sheet is drawn, is dark.</summary>
+    Private Shared Function Marked(page As Bitmap, mark As RectangleF) As Boolean
         Dim scale As Single = PapelA4Tests.Scale(page)
-        Return page.GetPixel(CInt(x * scale), CInt(y * scale))
+        Return page.GetPixel(CInt((mark.X + mark.Width / 2) * scale), CInt((mark.Y + mark.Height / 2) * scale)).GetBrightness() < 0.5
     End Function
 
     Private Shared Function Red(page As Bitmap, x As Single, y As Single) As Boolean
@@ -54,15 +54,13 @@ Public Class PapelA4Tests
                 If bet >= ListaColonne.Count Then Exit For
                 For Each n As Byte In ListaColonne(bet).Colonna
                     Dim mark As RectangleF = a4.AssegnaRectCom(n, rows(b), x, y)
-                    If At(page, mark.X + mark.Width / 2, mark.Y + mark.Height / 2).GetBrightness() > 0.5 Then found.Add("slip " & p & ": number " & n)
+                    If Not Marked(page, mark) Then found.Add("slip " & p & ": number " & n)
                 Next
             Next
             Dim count As RectangleF = a4.AssegnaRectNumJogoCom(6, x, y)
-            If At(page, count.X + count.Width / 2, count.Y + count.Height / 2).GetBrightness() > 0.5 Then found.Add("slip " & p & ": count")
+            If Not Marked(page, count) Then found.Add("slip " & p & ": count")
             ' a count of one digit, 5 shares, is marked on the units row, not on the tens row
-            Dim units As RectangleF = a4.AssegnaRectCotasNCom("5", 1, x, y), tens As RectangleF = a4.AssegnaRectCotasNCom("5", 0, x, y)
-            If At(page, units.X + units.Width / 2, units.Y + units.Height / 2).GetBrightness() > 0.5 OrElse
-                At(page, tens.X + tens.Width / 2, tens.Y + tens.Height / 2).GetBrightness() < 0.5 Then found.Add("slip " & p & ": 5 shares")
+            If Not Marked(page, a4.AssegnaRectCotasNCom("5", 1, x, y)) OrElse Marked(page, a4.AssegnaRectCotasNCom("5", 0, x, y)) Then found.Add("slip " & p & ": 5 shares")
         Next
         Return found
     End Function
