@@ -406,7 +406,8 @@ Public Class NavegadorWv
 
     ''' <summary>
     ''' Second stage of a bet. It re-clicks any number that is still unselected, then adds the slip
-    ''' to the cart only if the overlay is hidden. After that it advances to the next bet.
+    ''' to the cart only if the overlay is hidden, else it runs again. After that it advances to the
+    ''' next bet.
     ''' </summary>
     Private Async Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
         Timer2.Stop()
@@ -435,6 +436,8 @@ Public Class NavegadorWv
                 Else
                     Timer2.Start()
                 End If
+            Else
+                Timer2.Start()
             End If
         Catch ex As Exception
             ' The count is reset only by a successful Timer1 pass, so repeated failures here also

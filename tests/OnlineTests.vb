@@ -33,9 +33,12 @@ Public Class OnlineTests
                     ranges.Add(navegador.NUDapostaInicio.Value & "-" & navegador.NUDapostaFim.Value)
                     Dim started As Boolean = False
                     AddHandler navegador.WvMegasena.NavigationCompleted,
-                        Sub()
+                        Async Sub()
                             If started Then Return
                             started = True
+                            ' The site shows its overlay again once, just after the first bet's
+                            ' numbers are clicked.
+                            Await navegador.WvMegasena.CoreWebView2.ExecuteScriptAsync("var d = document.getElementById('dimScreen'), a = 0; document.addEventListener('click', function () { if (!a) a = 1; }); new MutationObserver(function () { if (a == 1 && d.className == 'hidden') { a = 2; d.className = ''; } }).observe(d, { attributes: true });")
                             navegador.CbTeimosinha.SelectedIndex = 1
                             navegador.MenuS_ColocarNoCarrinho_Iniciar.PerformClick()
                         End Sub
